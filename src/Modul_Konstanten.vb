@@ -91,6 +91,13 @@ Module Modul_Konstanten
     Public Const Beurteilungspegel As Byte = 2
     Public Const Abschaetzung As Byte = 3
     Public Const keinAussenlaerm As Byte = 4
+    Public Enum enuAussenlaermsituation As Byte
+        nicht_bestimmt = KEINE
+        Schalldaemmung_erechnet = Schalldaemmung
+        Beurteilungspegel_berechnet = Beurteilungspegel
+        Grobabschaetzung_Laerm_aus_StrausSchienenverkehr = Abschaetzung
+        kein = keinAussenlaerm
+    End Enum
 
     'Strassenverkehrssituation
     Public Const Wohnstrasse As Byte = 1
@@ -122,6 +129,16 @@ Module Modul_Konstanten
     ''' unknown Baujahr text reloads as "unbekannt" and not as an empty selection.
     ''' </summary>
     Public Const unbekannt As Byte = 0
+
+    ' Baualtersklassen, die Get_Baualtersklasse liefert (Codes wie oben)
+    Public Enum eBaujahr As Byte
+        Baujahr_undefiniert = unbekannt
+        Baujahr_bis_1978 = vor1978
+        Baujahr_1979_bis_1988 = j1978bis1989
+        Baujahr_1989_bis_1997 = j1989bis1998
+        Baujahr_1998_bis_2005 = j1998bis2005
+        Baujahr_ab_2006 = nach2005
+    End Enum
 
     'Orientierung
     Public Const Nord As Byte = 1
@@ -201,6 +218,13 @@ Module Modul_Konstanten
     Public Const Scheibenzwischenraum As Byte = 2
     Public Const Aufgesetzt As Byte = 3
     Public Const WienerSprosse As Byte = 4
+    Public Enum SprossenArt As Byte
+        keine = Modul_Konstanten.KEINE
+        glasteilend = Modul_Konstanten.Glasteilend
+        Scheibenzwischenraum = Modul_Konstanten.Scheibenzwischenraum
+        aufgesetzt = Modul_Konstanten.Aufgesetzt
+        WienerSprosse = Modul_Konstanten.WienerSprosse
+    End Enum
 
     'Sprossenkreuz
     Public Const KreuzEinfach As Byte = 1
@@ -294,6 +318,12 @@ Module Modul_Konstanten
     'Rollladen
     Public Const RL_neuAufsatz As Byte = 1
     Public Const RL_entfaellt As Byte = 2
+    Public Enum enuRollladen_Typ As Byte
+        nicht_bestimmt = KEINE
+        Rollladen_Aufsatz = RL_neuAufsatz
+        Rollladen_entfaellt = RL_entfaellt
+        kein_Rollladen = 3
+    End Enum
 
     'Rahmenwerkstoff
     Public Const R_Weichholz As Byte = 1

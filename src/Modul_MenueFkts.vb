@@ -156,7 +156,7 @@ Module Modul_MenueFkts
                     If ch <> 0 Then
                         Fenster_Neu(iFases, Projekt.Fassade(iFas).Fenster(ch).Fensterinfo.lfdNr)
                     Else
-                        form_Haupt.TreeView_Navi.Nodes(0).Nodes(iFas + 4).Nodes(2).Text = Projekt.Fassade(iFas).Fenster(ch).Fensterinfo.lfdNr
+                        form_Haupt.TreeView_Navi.Nodes(0).Nodes(iFases + 3).Nodes(2).Text = Projekt.Fassade(iFas).Fenster(ch).Fensterinfo.lfdNr
                     End If
                     .Fenster(ch) = Projekt.Fassade(iFas).Fenster(ch)
                 Next
