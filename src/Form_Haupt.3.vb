@@ -108,7 +108,7 @@ Partial Public Class Form_Haupt
         ' only when the dialog returns OK and both name and path are non-empty.
         If stfe = Windows.Forms.DialogResult.OK And stProjekt_Name <> "" And stProjekt_Pfad <> "" Then
             bStatus_Projekt = True
-            Me.Text = "FensterCheck - " & stProjekt_Name
+            Me.Text = "Uwin - " & stProjekt_Name
             Projekt_speichern(False, "")
         End If
 

@@ -543,7 +543,7 @@ Module Modul_Print
         Print_Tab(55)
         Print_Text("Orientierung:", gr, False, 10, "Times New Roman")
         Print_Tab(113)
-        str = " (gleich wie Fenster)"
+        str = " (gleich wie Fassade)"
         If (Projekt.Fassade(iFas).Fenster(iFen).Fensterinfo.OrientierungAbweichend = True) Then str = " (abweichend von Fassade)"
         Print_Text(Get_Orientierung(Projekt.Fassade(iFas).Fenster(iFen).Fensterinfo.Himmelsrichtung) & str, gr, False, 10, "Times New Roman")
         Print_Zeilenumbruch(10)
@@ -675,23 +675,23 @@ Module Modul_Print
         Print_Text(Get_Str_Rahmenmaterial(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial), gr, False, 10, "Times New Roman")
         Print_Zeilenumbruch(10)
 
-        ' Only material types 1 to 4 add a detail row.
-        If (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt = 1) Then
+        ' Only materials 1 to 4 add a detail row.
+        If (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = 1) Then
             'Holz
             Print_Tab(113)
             Print_Text(Get_Str_RahmenHolz(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt), gr, False, 10, "Times New Roman")
             Print_Zeilenumbruch(10)
-        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt = 4) Then
+        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = 4) Then
             'Holz-Alu
             Print_Tab(113)
             Print_Text(Get_Str_RahmenHolzAlu(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt), gr, False, 10, "Times New Roman")
             Print_Zeilenumbruch(10)
-        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt = 3) Then
+        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = 3) Then
             'Kunststoff
             Print_Tab(113)
             Print_Text(Get_Str_RahmenKunststoff(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt), gr, False, 10, "Times New Roman")
             Print_Zeilenumbruch(10)
-        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt = 2) Then
+        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = 2) Then
             'Alu-Stahl
             Print_Tab(113)
             Print_Text(Get_Str_RahmenAluStahl(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt), gr, False, 10, "Times New Roman")
