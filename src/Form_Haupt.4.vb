@@ -246,7 +246,8 @@ Partial Public Class Form_Haupt
                     ' Page 1 is the title and facade pages are 2 to a + 1.
                     If PrintDocument1.PrinterSettings.FromPage <= a + 1 Then 'Fassaden Drucken
                         iPage = PrintDocument1.PrinterSettings.FromPage
-                        Print_Fassade = (PrintDocument1.PrinterSettings.FromPage - 2) * 6
+                        ' PrintNr 4 steps to the next facade before it prints.
+                        Print_Fassade = (PrintDocument1.PrinterSettings.FromPage - 2) * 6 - 1
                         Print_Fenster = -1
                         PrintNr = 4
                         iSeiteAbschluss = 0
@@ -259,7 +260,8 @@ Partial Public Class Form_Haupt
                                 If a = PrintDocument1.PrinterSettings.FromPage Then '1. Seite drucken
                                     iPage = PrintDocument1.PrinterSettings.FromPage
                                     Print_Fassade = i1
-                                    Print_Fenster = i2
+                                    ' PrintNr 1 steps to the next window before it prints.
+                                    Print_Fenster = i2 - 1
                                     PrintNr = 1
                                     iSeiteAbschluss = 0
                                     Exit Sub
