@@ -125,7 +125,7 @@ Module Modul_Karteninterpretation
     Public Function GetTRY(ByVal iRow As Integer, ByVal dY As Integer, _
             ByVal iCol As Integer, ByVal dX As Integer) As String
 
-        Dim Testreferenzjahr As Drawing.Bitmap = New Drawing.Bitmap(exeDir & "\03_" & iRow & iCol & ".UW")
+        Dim Testreferenzjahr As Drawing.Bitmap = New Drawing.Bitmap(System.IO.Path.Combine(exeDir, "03_" & iRow & iCol & ".UW"))
         Dim col As Drawing.Color = Testreferenzjahr.GetPixel(dX, dY)
         ' Disposed straight after the read because GDI+ keeps the source file locked while the
         ' Bitmap is alive.
@@ -191,7 +191,7 @@ Module Modul_Karteninterpretation
     Public Function GetRadon(ByVal iRow As Integer, ByVal dY As Integer, _
             ByVal iCol As Integer, ByVal dX As Integer) As String
 
-        Dim Radon As Drawing.Bitmap = New Drawing.Bitmap(exeDir & "\06_" & iRow & iCol & ".UW")
+        Dim Radon As Drawing.Bitmap = New Drawing.Bitmap(System.IO.Path.Combine(exeDir, "06_" & iRow & iCol & ".UW"))
         Dim col As Drawing.Color = Radon.GetPixel(dX, dY)
         Radon.Dispose()
 
@@ -217,7 +217,7 @@ Module Modul_Karteninterpretation
     Public Function GetCBSchlagregen(ByVal iRow As Integer, ByVal dY As Integer, _
             ByVal iCol As Integer, ByVal dX As Integer) As String
 
-        Dim Schlagregen As Drawing.Bitmap = New Drawing.Bitmap(exeDir & "\05_" & iRow & iCol & ".UW")
+        Dim Schlagregen As Drawing.Bitmap = New Drawing.Bitmap(System.IO.Path.Combine(exeDir, "05_" & iRow & iCol & ".UW"))
         Dim col As Drawing.Color = Schlagregen.GetPixel(dX, dY)
         Schlagregen.Dispose()
         Select Case col
@@ -242,7 +242,7 @@ Module Modul_Karteninterpretation
     Public Function GetTBSchlagregen(ByVal iRow As Integer, ByVal dY As Integer, _
             ByVal iCol As Integer, ByVal dX As Integer) As String
 
-        Dim Schlagregen As Drawing.Bitmap = New Drawing.Bitmap(exeDir & "\05_" & iRow & iCol & ".UW")
+        Dim Schlagregen As Drawing.Bitmap = New Drawing.Bitmap(System.IO.Path.Combine(exeDir, "05_" & iRow & iCol & ".UW"))
         Dim col As Drawing.Color = Schlagregen.GetPixel(dX, dY)
         Schlagregen.Dispose()
         Select Case col
@@ -265,7 +265,7 @@ Module Modul_Karteninterpretation
     Public Function GetWindlastzone(ByVal iRow As Integer, ByVal dY As Integer, _
             ByVal iCol As Integer, ByVal dX As Integer) As String
 
-        Dim Windlastzonen As Drawing.Bitmap = New Drawing.Bitmap(exeDir & "\04_" & iRow & iCol & ".UW")
+        Dim Windlastzonen As Drawing.Bitmap = New Drawing.Bitmap(System.IO.Path.Combine(exeDir, "04_" & iRow & iCol & ".UW"))
         Dim col As Drawing.Color = Windlastzonen.GetPixel(dX, dY)
         Windlastzonen.Dispose()
 
@@ -291,7 +291,7 @@ Module Modul_Karteninterpretation
     Public Function GetKlima(ByVal iRow As Integer, ByVal dY As Integer, _
             ByVal iCol As Integer, ByVal dX As Integer) As String
 
-        Dim Klimazonen As Drawing.Bitmap = New Drawing.Bitmap(exeDir & "\02_" & iRow & iCol & ".UW")
+        Dim Klimazonen As Drawing.Bitmap = New Drawing.Bitmap(System.IO.Path.Combine(exeDir, "02_" & iRow & iCol & ".UW"))
         Dim col As Drawing.Color = Klimazonen.GetPixel(dX, dY)
         Klimazonen.Dispose()
 
@@ -318,7 +318,7 @@ Module Modul_Karteninterpretation
     Public Function GetBundesland(ByVal iRow As Integer, ByVal dY As Integer, _
             ByVal iCol As Integer, ByVal dX As Integer) As String
 
-        Dim Bundeslandkarte As Drawing.Bitmap = New Drawing.Bitmap(exeDir & "\01_" & iRow & iCol & ".UW")
+        Dim Bundeslandkarte As Drawing.Bitmap = New Drawing.Bitmap(System.IO.Path.Combine(exeDir, "01_" & iRow & iCol & ".UW"))
         Dim col As Drawing.Color = Bundeslandkarte.GetPixel(dX, dY)
         Bundeslandkarte.Dispose()
 

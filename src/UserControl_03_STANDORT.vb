@@ -17,6 +17,8 @@ Public Class UserControl_03_Standort
         bINET = False
 
         Me.Cursor = Cursors.WaitCursor
+        ' Tiles are 378x499 and the click code assumes that box size; font autoscaling (Mono) enlarges it.
+        PB_Karte_Teil.Size = New Size(378, 499)
         Panel_GK.Visible = False
         Panel_Ausstehend.Visible = False
         Button_left.Visible = False
@@ -422,7 +424,7 @@ Public Class UserControl_03_Standort
         Dim exeDir As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly.Location)
 
         ' Loads the tile image beside the executable. Example: iR = 3, iC = 5 loads "00_35.UW".
-        Me.PB_Karte_Teil.Image = New Bitmap(exeDir & "\00_" & iR & iC & ".UW")
+        Me.PB_Karte_Teil.Image = New Bitmap(System.IO.Path.Combine(exeDir, "00_" & iR & iC & ".UW"))
 
         Me.PB_Karte.Image = My.Resources._00_referenzkarte_deutschland_12_5proz_lin
         ' Positions the full 3024x3992 map (8x378 by 8x499) so the current tile lies behind

@@ -42,12 +42,12 @@ Module TestHilfen
         Return Obj.GetType().GetMethod(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(Obj, Args)
     End Function
 
-    ''' <summary>Runs Antwort on the first open form of type T once it shows: answers a modal dialog.</summary>
-    Sub BeiDialog(Of T As Form)(ByVal Antwort As Action(Of T))
+    ''' <summary>Runs Antwort on the first open form of type T (and title) once it shows: answers a modal dialog.</summary>
+    Sub BeiDialog(Of T As Form)(ByVal Antwort As Action(Of T), Optional ByVal Titel As String = Nothing)
         Dim Uhr As New Timer With {.Interval = 100}
         AddHandler Uhr.Tick, Sub()
                                  For Each F As Form In Application.OpenForms
-                                     If TypeOf F Is T AndAlso F.Visible Then
+                                     If TypeOf F Is T AndAlso F.Visible AndAlso (Titel Is Nothing OrElse F.Text = Titel) Then
                                          Uhr.Stop()
                                          Antwort(CType(F, T))
                                          Exit For
