@@ -90,3 +90,14 @@ Module TestHilfen
     End Function
 
 End Module
+
+Module Antworten
+
+    ''' <summary>Answers a message box with Yes.</summary>
+    Sub Ja(ByVal M As Form)
+        For Each B As Control In M.Controls
+            If B.Text = "Yes" Or B.Text = "Ja" Then CType(B, Button).PerformClick()
+        Next
+    End Sub
+
+End Module
