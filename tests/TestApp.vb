@@ -14,13 +14,16 @@ Module TestApp
     ''' <summary>The DEMO project as the program starts with it, the root node selected.</summary>
     Function Demo() As Form_Haupt
         Dim F As Form_Haupt = Haupt()
-        F.TreeView_Navi.SelectedNode = Nothing
+        LoescheDatenProjekt()
         Set_StandardDEFAULT()
         bStatus_Projekt = True
         stProjekt_Name = "DEMO-Version"
         DEFAULT_Var_Projekt()
         F.Create_TreeView()
         F.TreeView_Navi.SelectedNode = F.TreeView_Navi.Nodes(0)
+        F.RB_ohneLueftungswaermeverluste.Checked = True
+        F.RB_ohneSolargewinne.Checked = True
+        F.Update_Calc()
         Return F
     End Function
 
