@@ -234,14 +234,15 @@ Partial Public Class Dialog_Standardeinstellungen
             'Referenztypen für Austauschfenster
             Dim ID As Integer = 0
             If IsNothing(CB_ReferenzTyp.Items) = False Then
-                ' The loop stops at the first position where a list item equals the name at the
-                ' same position in REFERENZ_Fenster. ID is used for both lists, so the combo must
-                ' list the reference windows in the same order as REFERENZ_Fenster.
+                ' The loop stops at the first list item equal to the combo text; without a match
+                ' ID falls back to 0. ID is used for both lists, so the combo must list the
+                ' reference windows in the same order as REFERENZ_Fenster.
                 For ID = 0 To CB_ReferenzTyp.Items.Count - 1
-                    If CB_ReferenzTyp.Items(ID) = REFERENZ_Fenster(ID).Bezeichnung Then
+                    If CB_ReferenzTyp.Items(ID) = CB_ReferenzTyp.Text Then
                         Exit For
                     End If
                 Next
+                If ID = CB_ReferenzTyp.Items.Count Then ID = 0
 
             End If
             ' The name comes from the combo text, while the values below come from
@@ -257,7 +258,7 @@ Partial Public Class Dialog_Standardeinstellungen
     End Sub
 
     'OK
-    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' The values are stored before the dialog closes. Cancel skips Save_Var, so nothing from
         ' the controls reaches DEFAULT_Projekt.
         Save_Var()
@@ -265,7 +266,7 @@ Partial Public Class Dialog_Standardeinstellungen
         Me.Close()
     End Sub
     'Abbrechen
-    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
@@ -275,7 +276,7 @@ Partial Public Class Dialog_Standardeinstellungen
 
 #Region "Dialogoberfläche"
     'Fenster Baujahr Checkbox
-    Private Sub ChB_Fenster_Baujahr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_Fenster_Baujahr_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_Fenster_Baujahr.CheckedChanged
         If ChB_Fenster_Baujahr.Checked = True Then
             CB_Baujahr.Visible = True
         Else
@@ -286,7 +287,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
     'Fensterorientierung
-    Private Sub ChB_Fenster_Orientierung_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_Fenster_Orientierung_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_Fenster_Orientierung.CheckedChanged
         If ChB_Fenster_Orientierung.Checked = True Then
             CB_Fenster_Orientierung.Enabled = True
         Else
@@ -297,7 +298,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
     'Glas Baujahr gleich Fensterbaujahr
-    Private Sub ChB_Glas_BaujahrgleichFenster_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_Glas_BaujahrgleichFenster_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_Verglasung_BaujahrgleichFenster.CheckedChanged
         If ChB_Verglasung_BaujahrgleichFenster.Checked = True Then
             CB_Verglasung_BaujahrgleichFenster.Visible = False
         Else
@@ -305,7 +306,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
     'Glas Sprossen
-    Private Sub ChB_Sprossen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_Sprossen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_Verglasung_Sprossen.CheckedChanged
         If ChB_Verglasung_Sprossen.Checked = True Then
             CB_Verglasung_Sprossen.Visible = True
             CB_Verglasung_SprossenKreuz.Visible = True
@@ -330,7 +331,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
     'Glasmesswert
-    Private Sub ChB_MesswertEingabe_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_MesswertEingabe_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_Verglasung_MesswertEingabe.CheckedChanged
         If ChB_Verglasung_MesswertEingabe.Checked = True Then
             NUD_Verglasung_Ug.Enabled = True
         Else
@@ -338,7 +339,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
     'Rahmenmaterial Holzart
-    Private Sub CB_Rahmenmaterial_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_Rahmenmaterial_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Rahmenmaterial.SelectedIndexChanged
         ' All four detail combos are hidden first, so at most one is shown. A code outside 1 to 4
         ' leaves them all hidden.
         CB_Holz.Visible = False
@@ -357,21 +358,21 @@ Partial Public Class Dialog_Standardeinstellungen
         End Select
     End Sub
     'Aussenlärmsituation
-    Private Sub RB_Schalldaemmung_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RB_Schalldaemmung_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Schalldaemmung.CheckedChanged
         If RB_Schalldaemmung.Checked = True Then
             NUD_Schalldaemmung.Enabled = True
         Else
             NUD_Schalldaemmung.Enabled = False
         End If
     End Sub
-    Private Sub RB_Beurteilungspegel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RB_Beurteilungspegel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Beurteilungspegel.CheckedChanged
         If RB_Beurteilungspegel.Checked = True Then
             NUD_Beurteilungspegel.Enabled = True
         Else
             NUD_Beurteilungspegel.Enabled = False
         End If
     End Sub
-    Private Sub RB_Abschaetzung_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RB_Abschaetzung_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_Abschaetzung.CheckedChanged
         If RB_Abschaetzung.Checked = True Then
             Panel_Abschaetzung.Enabled = True
         Else
@@ -379,7 +380,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
     'Rollladenkasten
-    Private Sub CB_Rollladenkasten_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_Rollladenkasten_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Rollladenkasten.SelectedIndexChanged
         ' Code 4 (top-mounted box) shows the height panel and code 3 (front-mounted shutter) shows
         ' the curtain choice. Every other code hides both.
         If Get_Const_Rollladenkasten(CB_Rollladenkasten.Text) = 4 Then 'Aufsatz
@@ -394,7 +395,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
     'Botton Standard
-    Private Sub Button_Standard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Standard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Standard.Click
 
         ' bLoad stays True while the standard values are written back into the controls, so
         ' Save_Var and its sub-procedures store nothing during the refill. If Set_StandardDEFAULT
@@ -408,7 +409,7 @@ Partial Public Class Dialog_Standardeinstellungen
 
 
     'Dialog Form Load
-    Private Sub Dialog_Standardeinstellungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Dialog_Standardeinstellungen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The same guard applies while the controls are first filled from the stored data, so
         ' nothing is written back during loading.

@@ -1,7 +1,7 @@
 Partial Public Class Dialog_Standardeinstellungen
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button_GK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_GK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_GK.Click
         ' The textbox strings are converted implicitly to Single, so text that is not a number
         ' throws before any lookup runs. X takes TB_Breitengrad and Y takes TB_Laengengrad, the
         ' same order they are written back in Update_Ergebnisse.
@@ -51,7 +51,7 @@ Partial Public Class Dialog_Standardeinstellungen
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Button_Fenstertyp_Auswahl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Fenstertyp_Auswahl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Fenstertyp_Auswahl.Click
         ' The selection dialog is shared with Button_A_Fenstertyp_Click, so its selection and
         ' picture are reset to this window type before every ShowDialog.
         Call Update_Panel(Dialog_Fenstertyp_Auswahl.Panel_alles, NUD_Fenstertyp.Value)   'setzt Auswahl des entsprechenden Fenstertyps (vor Oeffnen von Auswahl-Dialog)
@@ -63,7 +63,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
 
-    Private Sub NUD_Fenstertyp_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_Fenstertyp_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_Fenstertyp.Validating
         ' Only type 13 has the extra side below h2, and its lower side then lies under h1, hence
         ' the label change.
         If NUD_Fenstertyp.Value = 13 Then
@@ -90,7 +90,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
 
-    Private Sub ChB_RV_h1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_RV_h1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_h1.CheckedChanged
         If ChB_RV_h1.Checked Then
             NUD_RV_Seite_h1.Enabled = True
             ' Checking starts the width at 100 and unchecking forces 0, so a previously entered
@@ -103,7 +103,7 @@ Partial Public Class Dialog_Standardeinstellungen
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub ChB_RV_h2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_RV_h2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_h2.CheckedChanged
         If ChB_RV_h2.Checked Then
             NUD_RV_Seite_h2.Enabled = True
             NUD_RV_Seite_h2.Value = 100
@@ -114,7 +114,7 @@ Partial Public Class Dialog_Standardeinstellungen
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub ChB_RV_oben_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_RV_oben_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_oben.CheckedChanged
         If ChB_RV_oben.Checked Then
             NUD_RV_oben.Enabled = True
             NUD_RV_oben.Value = 100
@@ -125,7 +125,7 @@ Partial Public Class Dialog_Standardeinstellungen
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub ChB_RV_unten_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_RV_unten_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_unten.CheckedChanged
         If ChB_RV_unten.Checked Then
             NUD_RV_unten.Enabled = True
             NUD_RV_unten.Value = 100
@@ -136,7 +136,7 @@ Partial Public Class Dialog_Standardeinstellungen
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub ChB_RV_unter_h2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_RV_unter_h2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_unter_h2.CheckedChanged
         If ChB_RV_unter_h2.Checked Then
             NUD_RV_unter_h2.Enabled = True
             NUD_RV_unter_h2.Value = 100
@@ -247,7 +247,7 @@ Partial Public Class Dialog_Standardeinstellungen
         Call Update_PBBemassung(NUD_A_Fenstertyp.Value, PB_A_Bemassung)
     End Sub
 
-    Private Sub Button_A_Fenstertyp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_A_Fenstertyp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_A_Fenstertyp.Click
         Call Update_Panel(Dialog_Fenstertyp_Auswahl.Panel_alles, NUD_A_Fenstertyp.Value)    'setzt Auswahl des entsprechenden Fenstertyps (vor Oeffnen von Auswahl-Dialog)
         Call Update_PBBemassung(NUD_A_Fenstertyp.Value, Dialog_Fenstertyp_Auswahl.PB_Bemassung)  'zeigt entsprechende Bemassung im Auswahl-Dialog an
         If Dialog_Fenstertyp_Auswahl.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -259,7 +259,7 @@ Partial Public Class Dialog_Standardeinstellungen
     ''' The replacement-side handlers do not call Update_VonBestand_Rahmenanteil, because they edit
     ''' the replacement itself.
     ''' </summary>
-    Private Sub ChB_A_RV_h1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_A_RV_h1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_A_RV_h1.CheckedChanged
         If ChB_A_RV_h1.Checked Then
             NUD_A_RV_h1.Enabled = True
             NUD_A_RV_h1.Value = 100
@@ -270,7 +270,7 @@ Partial Public Class Dialog_Standardeinstellungen
 
     End Sub
 
-    Private Sub ChB_A_RV_oben_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_A_RV_oben_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_A_RV_oben.CheckedChanged
         If ChB_A_RV_oben.Checked Then
             NUD_A_RV_oben.Enabled = True
             NUD_A_RV_oben.Value = 100
@@ -291,7 +291,7 @@ Partial Public Class Dialog_Standardeinstellungen
 
     End Sub
 
-    Private Sub ChB_A_RV_unten_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_A_RV_unten_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_A_RV_unten.CheckedChanged
         If ChB_A_RV_unten.Checked Then
             NUD_A_RV_unten.Enabled = True
             NUD_A_RV_unten.Value = 100
@@ -302,7 +302,7 @@ Partial Public Class Dialog_Standardeinstellungen
 
     End Sub
 
-    Private Sub ChB_A_RV_unter_h2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_A_RV_unter_h2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_A_RV_unter_h2.CheckedChanged
         If ChB_A_RV_unter_h2.Checked Then
             NUD_A_RV_unter_h2.Enabled = True
             NUD_A_RV_unter_h2.Value = 100
@@ -314,7 +314,7 @@ Partial Public Class Dialog_Standardeinstellungen
     End Sub
 
 
-    Private Sub NUD_Gebaeude_Baujahr_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_Gebaeude_Baujahr_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_Gebaeude_Baujahr.Validating
         ' The renovation year is raised to the building year even while ChB_Saniert is unchecked;
         ' the message appears only when it is checked. For example, building year 1975 with
         ' renovation year 1960 gives renovation year 1975.
@@ -336,7 +336,7 @@ Partial Public Class Dialog_Standardeinstellungen
 
     End Sub
 
-    Private Sub ChB_Saniert_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_Saniert_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_Saniert.CheckedChanged
         If ChB_Saniert.Checked Then
             NUD_Saniert.Enabled = True
         Else
@@ -344,7 +344,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
 
-    Private Sub RB_FenstertypVonBestand_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RB_FenstertypVonBestand_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_FenstertypVonBestand.CheckedChanged
         If RB_FenstertypVonBestand.Checked Then
             ' F_Geometrie is 1 while RB_FenstertypVonBestand is checked and 2 otherwise. The type
             ' panel is locked because the geometry is copied.
@@ -361,7 +361,7 @@ Partial Public Class Dialog_Standardeinstellungen
     ''' This has the same body as RB_FenstertypVonBestand_CheckedChanged and tests the same button,
     ''' so whichever of the pair fires, the state is the same.
     ''' </summary>
-    Private Sub RB_neuerFenstertyp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RB_neuerFenstertyp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_neuerFenstertyp.CheckedChanged
         If RB_FenstertypVonBestand.Checked Then
             DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 1
             Call Set_Bestand_Rahmenanteil()
@@ -378,6 +378,9 @@ Partial Public Class Dialog_Standardeinstellungen
         Call Save_Var_Sprossen()
         DEFAULT_Projekt.Fenster.Austauschfenster.R_Sprossen.SprossenArt = DEFAULT_Projekt.Fenster.Verglasungsinfo1.Sprossen.SprossenArt
         DEFAULT_Projekt.Fenster.Austauschfenster.R_Sprossen.SprossenKreuz = DEFAULT_Projekt.Fenster.Verglasungsinfo1.Sprossen.SprossenKreuz
+        ' Update_Anzeige_A_Sprossen also sets ChB_A_Sprossen from this flag, so the flag must
+        ' hold the box's current state.
+        DEFAULT_Projekt.Fenster.Austauschfenster.R_Sprossen_VonBestand = ChB_A_Sprossen.Checked
         Call Update_Anzeige_A_Sprossen()
     End Sub
 
@@ -411,48 +414,48 @@ Partial Public Class Dialog_Standardeinstellungen
     ''' Each dimension edit of the existing window is passed on to the replacement only while
     ''' RB_FenstertypVonBestand is checked.
     ''' </summary>
-    Private Sub NUD_b1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_b1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_b1.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_b2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_b2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_b2.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_h1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_h1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_h1.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_h2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_h2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_h2.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_a_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_a_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_a.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_RV_Seite_h1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_RV_Seite_h1_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_RV_Seite_h1.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_RV_oben_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_RV_oben_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_RV_oben.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_RV_Seite_h2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_RV_Seite_h2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_RV_Seite_h2.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_RV_unten_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_RV_unten_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_RV_unten.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
-    Private Sub NUD_RV_unter_h2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub NUD_RV_unter_h2_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles NUD_RV_unter_h2.Validating
         Update_VonBestand_Rahmenanteil()
     End Sub
 
 
-    Private Sub ChB_A_RL_VonBestand_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_A_RL_VonBestand_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_A_RL_VonBestand.CheckedChanged
         ' The shutter details are hidden when they are taken from the existing window.
         If ChB_A_RL_VonBestand.Checked = True Then
             Panel_Rolladen.Visible = False
@@ -461,7 +464,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
 
-    Private Sub ChB_A_Sprossen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ChB_A_Sprossen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_A_Sprossen.CheckedChanged
         ' The bars are copied only at the moment of checking. Later changes of the existing bars
         ' arrive through the SelectedIndexChanged handlers below.
         If ChB_A_Sprossen.Checked Then
@@ -480,20 +483,20 @@ Partial Public Class Dialog_Standardeinstellungen
 
     End Sub
 
-    Private Sub CB_Verglasung_Sprossen_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_Verglasung_Sprossen_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Verglasung_Sprossen.SelectedIndexChanged
         ' Changes are passed on only while the existing window has bars checked.
         If ChB_Verglasung_Sprossen.Checked Then
             Update_VonBestand_Sprossen()
         End If
     End Sub
 
-    Private Sub CB_Verglasung_SprossenKreuz_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_Verglasung_SprossenKreuz_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Verglasung_SprossenKreuz.SelectedIndexChanged
         If ChB_Verglasung_Sprossen.Checked Then
             Update_VonBestand_Sprossen()
         End If
     End Sub
 
-    Private Sub CB_A_Sprossen_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_A_Sprossen_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_A_Sprossen.SelectedIndexChanged
         ' With no bars there is no cross layout, so it is cleared and locked.
         If CB_A_Sprossen.Text = "keine" Then
             CB_A_SprossenKreuz.Text = Nothing
@@ -503,7 +506,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
 
-    Private Sub RB_A_RL_entfaellt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RB_A_RL_entfaellt_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_A_RL_entfaellt.CheckedChanged
         If RB_A_RL_entfaellt.Checked Then
             Panel_Aufsatzrollladenkasten.Visible = False
         Else
@@ -511,7 +514,7 @@ Partial Public Class Dialog_Standardeinstellungen
         End If
     End Sub
 
-    Private Sub CB_Fassade_Orientierung_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_Fassade_Orientierung_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Fassade_Orientierung.SelectedIndexChanged
         ' The window orientation follows the facade until ChB_Fenster_Orientierung marks it as set
         ' separately.
         If ChB_Fenster_Orientierung.Checked = False Then
@@ -520,7 +523,7 @@ Partial Public Class Dialog_Standardeinstellungen
     End Sub
 
 
-    Private Sub CB_Baujahr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CB_Baujahr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Baujahr.SelectedIndexChanged
         ' The glazing year follows the window year only while ChB_Verglasung_BaujahrgleichFenster
         ' is checked.
         If ChB_Verglasung_BaujahrgleichFenster.Checked = True Then

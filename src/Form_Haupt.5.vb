@@ -247,7 +247,9 @@ Partial Public Class Form_Haupt
 
     Private Sub Untermenue_Extras_Standardeinstellungen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Untermenue_Extras_Standardeinstellungen.Click
         Dim Dialog_Standard As New Dialog_Standardeinstellungen
-        Dialog_Standard.ShowDialog()
+        ' The dialog's handlers write into DEFAULT_Projekt before OK: only OK keeps them.
+        Dim DEFAULT_Vorher As DEFAULT_Projekt_DATA = DEFAULT_Projekt
+        If Dialog_Standard.ShowDialog() <> Windows.Forms.DialogResult.OK Then DEFAULT_Projekt = DEFAULT_Vorher
     End Sub
 
     Private Sub ReferenzwerteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenzwerteToolStripMenuItem.Click
