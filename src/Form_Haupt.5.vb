@@ -131,7 +131,6 @@ Partial Public Class Form_Haupt
             End Select
             If Not IsNothing(CTRL) Then Panel_Anzeige.Controls.Add(CTRL)
         End If
-        Hauptmenue_Bearbeiten.Invalidate()
         Hauptmenue_Bearbeiten_Paint(Hauptmenue_Bearbeiten, Nothing)
     End Sub
 
