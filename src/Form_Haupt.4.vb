@@ -489,7 +489,7 @@ Partial Public Class Form_Haupt
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
-        PageSetupDialog2.Document = PrintDocument1
+        PageSetupDialog2.Document = PrintDocument2
         PageSetupDialog2.ShowDialog()
     End Sub
 

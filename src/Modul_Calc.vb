@@ -1933,9 +1933,9 @@ Module Modul_Calc
                 Fl_Element = Get_Flaeche_Element(i, j, bReferenz)
                 Uw = Get_Uw(i, j, bReferenz)
                 UWxFlaeche = Uw * Fl_Element
-                ' Existing windows take UWert_AufsatzRK. Reference windows take
-                ' RL_Durchgangskoeff, even when the box height comes from the existing window.
-                Ur = Projekt.Fassade(i).Fenster(j).Rollladen.UWert_AufsatzRK
+                ' Existing windows take the U-value of their UWert_AufsatzRK code. Reference windows
+                ' take RL_Durchgangskoeff, even when the box height comes from the existing window.
+                Ur = Get_UWert_AufsatzRK(Projekt.Fassade(i).Fenster(j).Rollladen.UWert_AufsatzRK)
                 If bReferenz Then
                     Ur = Projekt.Fassade(i).Fenster(j).Austauschfenster.RL_Durchgangskoeff
                 End If

@@ -295,7 +295,7 @@ Module Modul_Print
         Print_Text("Ausgabe der Energiekennzahlen erfolgt ohne Solargewinne:", gr, False, 10, "Times New Roman")
         Print_Tab(145)
         str = "ja"
-        If (Projekt.bMitLueftungswaermeverluste = True) Then str = "nein"
+        If (Projekt.bMitSolargewinne = True) Then str = "nein"
         Print_Text(str, gr, False, 10, "Times New Roman")
         Print_Zeilenumbruch(10)
 
@@ -652,7 +652,7 @@ Module Modul_Print
                 Print_Tab(55)
                 Print_Text("- einer Höhe von hR = " & Projekt.Fassade(iFas).Fenster(iFen).Rollladen.Hohe_AufsatzRK & " mm und", gr, False, 10, "Times New Roman")
                 Print_Zeilenumbruch(10)
-                Print_Text("- einem U-Wert von UF = " & Projekt.Fassade(iFas).Fenster(iFen).Rollladen.UWert_AufsatzRK & " W/(m² K) (nachträglich gedämmt)", gr, False, 10, "Times New Roman")
+                Print_Text("- einem U-Wert von UF = " & Get_UWert_AufsatzRK(Projekt.Fassade(iFas).Fenster(iFen).Rollladen.UWert_AufsatzRK) & " W/(m² K) (" & Get_Str_UWert_AufsatzRK(Projekt.Fassade(iFas).Fenster(iFen).Rollladen.UWert_AufsatzRK) & ")", gr, False, 10, "Times New Roman")
                 Print_Zeilenumbruch(10)
         End Select
 
@@ -862,20 +862,20 @@ Module Modul_Print
         Print_Tab(55)
         Print_Text("Baukörperanschlussfuge", gr, False, 10, "Times New Roman")
         Print_Tab(113)
-        Print_Text(Get_Laenge_BaukoerperAnschlussFuge(iFas, iFen, False) & " mm", gr, False, 10, "Times New Roman")
+        Print_Text(Get_Laenge_BaukoerperAnschlussFuge(iFas, iFen, False) & " m", gr, False, 10, "Times New Roman")
         Print_Zeilenumbruch(10)
 
         Print_Tab(55)
         Print_Text("Dichtungen", gr, False, 10, "Times New Roman")
         Print_Tab(113)
-        Print_Text(Get_Laenge_Dichtung(iFas, iFen, False) & " mm", gr, False, 10, "Times New Roman")
+        Print_Text(Get_Laenge_Dichtung(iFas, iFen, False) & " m", gr, False, 10, "Times New Roman")
         Print_Zeilenumbruch(10)
 
 
         Print_Tab(55)
         Print_Text("Randverbund Glas", gr, False, 10, "Times New Roman")
         Print_Tab(113)
-        Print_Text(Get_Randverbund_Glas(iFas, iFen, False) & " mm", gr, False, 10, "Times New Roman")
+        Print_Text(Get_Randverbund_Glas(iFas, iFen, False) & " m", gr, False, 10, "Times New Roman")
         Print_Zeilenumbruch(10)
 
 
@@ -883,7 +883,7 @@ Module Modul_Print
         Print_Text("Randverbund Paneel", gr, False, 10, "Times New Roman")
         Print_Tab(113)
         ' CByte throws OverflowException for window indexes above 255.
-        Print_Text(Get_Randverbund_Paneel(iFas, CByte(iFen), False) & " mm", gr, False, 10, "Times New Roman")
+        Print_Text(Get_Randverbund_Paneel(iFas, CByte(iFen), False) & " m", gr, False, 10, "Times New Roman")
         Print_Zeilenumbruch(10)
 
 

@@ -11,6 +11,11 @@ Public Class DruckTests
         Assert.Equal(Rufe(F, "Max_Page_2"), Drucke(F.PrintDocument2).Count)
         Assert.False(F.ProjektAusdruckToolStripMenuItem.Enabled)
         Assert.False(F.ZusammenfassungToolStripMenuItem.Enabled)
+        ' Page 1 answers "ohne Solargewinne" from the solar setting, ventilation losses staying off.
+        F.RB_mitSolargewinne.Checked = True
+        Dim Mit As String = Bild(Drucke(F.PrintDocument2)(0))
+        Projekt.bMitSolargewinne = False
+        Assert.NotEqual(Mit, Bild(Drucke(F.PrintDocument2)(0)))
     End Sub
 
     <Fact>

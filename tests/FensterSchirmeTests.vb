@@ -41,4 +41,14 @@ Public Class FensterSchirmeTests
         Assert.NotEqual(Uw, F.Label_Erg_Uw.Text)
     End Sub
 
+    <Fact>
+    Public Sub Ungedaemmter_Aufsatzkasten_hebt_qe()
+        Demo()
+        Projekt.Fassade(0).Fenster(0).Rollladen.Rollladenkasten = 4
+        Projekt.Fassade(0).Fenster(0).Rollladen.UWert_AufsatzRK = superGedaemmt
+        Dim qe As Single = Get_qe(False)
+        Projekt.Fassade(0).Fenster(0).Rollladen.UWert_AufsatzRK = unGedaemmt
+        Assert.True(Get_qe(False) > qe)
+    End Sub
+
 End Class
