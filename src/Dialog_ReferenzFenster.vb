@@ -83,6 +83,9 @@ Public Class Dialog_ReferenzFenster
                 Me.Panel_Eingabe.Enabled = False
                 iCurRef = -1
             Else
+                For Each LI As ListViewItem In Me.ListView_Fenstertyp.Items
+                    If LI.Tag = iCurRef Then LI.Text = REFERENZ_Fenster(iCurRef).Bezeichnung
+                Next
                 iCurRef = -1
                 Me.Panel_Eingabe.Enabled = False
             End If
@@ -189,6 +192,8 @@ Public Class Dialog_ReferenzFenster
             Else
                 ' Later entries shift down one slot and the last slot is dropped. Their indices
                 ' fall by one, so the list is rebuilt to renew the Tags.
+                iCurRef = -1
+                Me.Panel_Eingabe.Enabled = False
                 For j = i To REFERENZ_Fenster.Length - 2
                     REFERENZ_Fenster(j) = REFERENZ_Fenster(j + 1)
                 Next
