@@ -2,10 +2,12 @@ Partial Public Class Dialog_Standardeinstellungen
     Inherits System.Windows.Forms.Form
 
     Private Sub Button_GK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_GK.Click
-        ' The textbox strings are converted implicitly to Single, so text that is not a number
-        ' throws before any lookup runs. X takes TB_Breitengrad and Y takes TB_Laengengrad, the
+        ' The textbox strings are parsed as Single, so text that is not a number ends the
+        ' handler before any lookup runs. X takes TB_Breitengrad and Y takes TB_Laengengrad, the
         ' same order they are written back in Update_Ergebnisse.
-        Update_Ergebnisse(New PointF(TB_Breitengrad.Text, TB_Laengengrad.Text))
+        Dim X, Y As Single
+        If Not Single.TryParse(TB_Breitengrad.Text, X) OrElse Not Single.TryParse(TB_Laengengrad.Text, Y) Then Exit Sub
+        Update_Ergebnisse(New PointF(X, Y))
         ' The colour is set only after Update_Ergebnisse returns, so a failed lookup leaves it
         ' unchanged.
         Button_GK.BackColor = Color.CornflowerBlue
@@ -57,9 +59,10 @@ Partial Public Class Dialog_Standardeinstellungen
         Call Update_Panel(Dialog_Fenstertyp_Auswahl.Panel_alles, NUD_Fenstertyp.Value)   'setzt Auswahl des entsprechenden Fenstertyps (vor Oeffnen von Auswahl-Dialog)
         Call Update_PBBemassung(NUD_Fenstertyp.Value, Dialog_Fenstertyp_Auswahl.PB_Bemassung)  'zeigt entsprechende Bemassung im Auswahl-Dialog an
         If Dialog_Fenstertyp_Auswahl.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            ' Setting Value does not raise Validating, so panels and dimensions are refreshed only
-            ' when NUD_Fenstertyp later loses focus.
+            ' Setting Value does not raise Validating, so the handler is called directly to refresh
+            ' panels and dimensions.
             NUD_Fenstertyp.Value = Get_Panel_Selected(Dialog_Fenstertyp_Auswahl.Panel_alles)                                                    'aktualisiert NUD_Fenstertyp
+            Call NUD_Fenstertyp_Validating(NUD_Fenstertyp, New System.ComponentModel.CancelEventArgs())
         End If
     End Sub
 
@@ -252,6 +255,7 @@ Partial Public Class Dialog_Standardeinstellungen
         Call Update_PBBemassung(NUD_A_Fenstertyp.Value, Dialog_Fenstertyp_Auswahl.PB_Bemassung)  'zeigt entsprechende Bemassung im Auswahl-Dialog an
         If Dialog_Fenstertyp_Auswahl.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             NUD_A_Fenstertyp.Value = Get_Panel_Selected(Dialog_Fenstertyp_Auswahl.Panel_alles)                                                    'aktualisiert NUD_A_Fenstertyp
+            Call NUD_A_Fenstertyp_Validating(NUD_A_Fenstertyp, New System.ComponentModel.CancelEventArgs())
         End If
     End Sub
 
