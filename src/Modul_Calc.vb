@@ -186,6 +186,7 @@ Module Modul_Calc
         Anteil_Rahmen = Get_Anteil_Rahmen(iFassade, iFenster, bReferenz)
         Paneel_Uw = Get_Up(iFassade, iFenster, bReferenz)
         Anteil_Paneel = Get_Anteil_Paneel(iFassade, iFenster, bReferenz)
+        If Anteil_Paneel = 0 Then Paneel_Uw = 0
         Glas_Uw = Get_Ug(iFassade, iFenster, bReferenz)
         Anteil_Glas = Get_Anteil_Glas(Anteil_Rahmen, Anteil_Paneel)
 
@@ -2110,7 +2111,7 @@ Module Modul_Calc
     ''' </summary>
     Function Get_Sektor_NOSW(ByVal rotation As Single) As Byte
 
-        If (rotation >= -45 And rotation < 45) Or rotation >= 315 Then
+        If (rotation >= -45 And rotation < 45) Or rotation >= 315 Or (rotation >= -360 And rotation < -315) Then
             Return 1
         ElseIf (rotation >= -135 And rotation < -45) Or (rotation >= 225 And rotation < 315) Then
             Return 7
