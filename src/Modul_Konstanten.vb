@@ -1594,7 +1594,7 @@ Module Modul_Konstanten
     Function Get_Str_SprossenArt(ByVal btSprossenArt As Byte) As String
         Select Case btSprossenArt
             Case Glasteilend
-                Return "Glasteilend"
+                Return "glasteilend"
 
             Case Scheibenzwischenraum
                 Return "im Scheibenzwischenraum"
