@@ -169,7 +169,7 @@ Module Modul_Koordinaten
         a = cosq2 * dX / rho
 
         ' Entzerrung meridianstreifenbezogener Hochwerte y
-        gkr = a * radiusL + a * a * a * radiusL * (1 - sinX * sinX + cosn2) / 6 + a * a * a * a * a * radiusL * (5 - 18 * sinX * sinX * sinX * sinX * sinX * sinX) / 120
+        gkr = a * radiusL + a * a * a * radiusL * (1 - sinX * sinX + cosn2) / 6 + a * a * a * a * a * radiusL * (5 - 18 * sinX * sinX + sinX * sinX * sinX * sinX) / 120
 
         '	entzerrung meridianstreifenbezogener Rechtswerte x
         gkh = CSng(beta1 * geoX - beta2 * Math.Sin(2 * geom) + beta3 * Math.Sin(4 * geom) - beta4 * Math.Sin(6 * geom) + beta5 * Math.Sin(8 * geom))
