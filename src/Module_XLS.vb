@@ -32,10 +32,12 @@ Module Module_XLS
         If XLSBlatt_exists = True Then
             Dim ws_Rfenster As Excel.Worksheet = wb_XLS.Worksheets("Referenzfenster")
 
-            Dim maxRow As Integer = ws_Rfenster.Cells.Find("*", System.Reflection.Missing.Value, _
+            Dim lastCell As Excel.Range = ws_Rfenster.Cells.Find("*", System.Reflection.Missing.Value, _
                                         Excel.XlFindLookIn.xlValues, System.Reflection.Missing.Value, _
                                         Excel.XlSearchOrder.xlByRows, Excel.XlSearchDirection.xlPrevious, _
-                                        System.Reflection.Missing.Value, System.Reflection.Missing.Value).Row
+                                        System.Reflection.Missing.Value, System.Reflection.Missing.Value)
+            Dim maxRow As Integer = 1
+            If IsNothing(lastCell) = False Then maxRow = lastCell.Row
 
             For i As Integer = 2 To maxRow
 
