@@ -46,6 +46,7 @@ Partial Public Class UserControl_10_Rahmenanteil
         AddHandler ChB_RV_h2.CheckedChanged, AddressOf Calc
         AddHandler ChB_RV_Oben.CheckedChanged, AddressOf Calc
         AddHandler ChB_RV_unten.CheckedChanged, AddressOf Calc
+        AddHandler ChB_RV_unter_h2.CheckedChanged, AddressOf Calc
 
         ' The Calc handlers are already attached, so each assignment in here refreshes the
         ' results. The Save_calc handlers are attached afterwards.
@@ -106,6 +107,7 @@ Partial Public Class UserControl_10_Rahmenanteil
         ' Zero marks a width or height that the type does not use. Switching to a type that needs
         ' b2 or h2 replaces a zero with the project default, but keeps a value the user already
         ' entered.
+        Panel_RV_unter_h2.Visible = False
         Select Case iTyp
             Case 1, 2, 3, 4, 5, 6, 7, 9, 10, 11
                 Panel_b2.Visible = False
