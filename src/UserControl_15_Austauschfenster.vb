@@ -275,7 +275,7 @@ Public Class UserControl_15_Austauschfenster
             If CB_ReferenzTyp.Items.Count > 0 Then CB_ReferenzTyp.SelectedValue = "Werkseinstellung"
             ' Setting the text selects the first catalogue entry, which copies its values through
             ' SelectedIndexChanged.
-            CB_ReferenzTyp.Text = REFERENZ_Fenster(0).Bezeichnung
+            If CB_ReferenzTyp.Items.Count > 0 Then CB_ReferenzTyp.Text = REFERENZ_Fenster(0).Bezeichnung
         Else
             Panel_Referenzfenster.Enabled = True
             CB_ReferenzTyp.Enabled = False
@@ -410,9 +410,10 @@ Public Class UserControl_15_Austauschfenster
         Call Update_Panel(Dialog_Fenstertyp_Auswahl.Panel_alles, NUD_Fenstertyp.Value)
         Call Update_PBBemassung(NUD_Fenstertyp.Value, Dialog_Fenstertyp_Auswahl.PB_Bemassung)
         If Dialog_Fenstertyp_Auswahl.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' Validating runs only when focus leaves NUD_Fenstertyp. A value set here refreshes
-            ' the size fields and the picture only at that point.
+            ' Setting Value does not raise Validating, so the handler is called directly to refresh
+            ' the size fields and the picture.
             NUD_Fenstertyp.Value = Get_Panel_Selected(Dialog_Fenstertyp_Auswahl.Panel_alles)
+            Call NUD_Fenstertyp_Validating(NUD_Fenstertyp, New System.ComponentModel.CancelEventArgs())
         End If
 
     End Sub
