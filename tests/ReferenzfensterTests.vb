@@ -30,6 +30,25 @@ Public Class ReferenzfensterTests
         Assert.Equal("", Projektdaten_XLS_einlesen(Datei("Ohne_Referenzfenster.xlsx")))
         Assert.True(Gemeldet)
         Assert.Equal(1, REFERENZ_Fenster.Length)
+        Assert.Equal("", Projektdaten_XLS_einlesen(Datei("Leeres_Blatt_Referenzfenster.xlsx")))
+        Assert.Equal(1, REFERENZ_Fenster.Length)
+    End Sub
+
+    <Fact>
+    Public Sub Loeschen_des_bearbeiteten_Eintrags_beendet_die_Bearbeitung()
+        Haupt()
+        Referenz_einlesen()
+        Using D As New Dialog_ReferenzFenster
+            D.Show()
+            D.Button_Neu.PerformClick()
+            D.Button_Speichern.PerformClick()
+            D.ListView_Fenstertyp.FindItemWithText("Ref 1").Selected = True
+            D.Button_Bearbeiten.PerformClick()
+            D.Button_Loeschen.PerformClick()
+            D.OK_Button.PerformClick()
+        End Using
+        Assert.Equal(1, REFERENZ_Fenster.Length)
+        Assert.Equal("Grundeinstellung", REFERENZ_Fenster(0).Bezeichnung)
     End Sub
 
     <Fact>

@@ -12,6 +12,7 @@ Public Class StandardeinstellungenTests
         Oeffne(F, Sub(D)
                       D.CB_Fassade_Orientierung.Text = "Nord"
                       D.CB_Rahmenmaterial.Text = Get_Str_Rahmenmaterial(3)
+                      D.CB_Vorbau_Behang.Text = Get_Str_RK_Vorbau_Behang(Vorbau_BehangAussen)
                       D.OK_Button.PerformClick()
                   End Sub)
         Assert.Equal(0.0F, DEFAULT_Projekt.Fassade.Himmelsrichtung)
@@ -21,7 +22,9 @@ Public Class StandardeinstellungenTests
         F.Untermenue_Bearbeiten_NeueFassade.PerformClick()
         Assert.Equal(0.0F, Projekt.Fassade(1).Himmelsrichtung)
         Assert.Equal(CByte(3), Projekt.Fassade(1).Fenster(0).Rahmeninfo.Rahmenmaterial)
+        Assert.Equal(Vorbau_BehangAussen, Projekt.Fassade(1).Fenster(0).Rollladen.Vorbau_Behang)
 
+        Referenz_einlesen()
         Rufe(F, "Form_Haupt_FormClosed", F, New FormClosedEventArgs(CloseReason.UserClosing))
         Set_StandardDEFAULT()
         Standard_einlesen()
@@ -58,6 +61,15 @@ Public Class StandardeinstellungenTests
         Assert.Equal("West", Gezeigt)
         Assert.Equal(270.0F, DEFAULT_Projekt.Fassade.Himmelsrichtung)
         Assert.Equal(CByte(3), DEFAULT_Projekt.GebaeudeInfo.Heizsystem)
+    End Sub
+
+    <Fact>
+    Public Sub Koordinaten_die_keine_Zahl_sind_werden_nicht_nachgeschlagen()
+        Using D As New Dialog_Standardeinstellungen
+            D.TB_Breitengrad.Text = ""
+            Rufe(D, "Button_GK_Click", D.Button_GK, EventArgs.Empty)
+            Assert.Equal("", D.TB_Bundesland.Text)
+        End Using
     End Sub
 
 End Class
