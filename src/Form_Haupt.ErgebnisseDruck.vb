@@ -153,55 +153,55 @@ Partial Public Class Form_Haupt
             If IsNothing(Panel_Anzeige.Controls) = False Then
                 i = CByte(TreeView_Navi.SelectedNode.Tag)
                 Select Case i
-                    Case 2 'Projektdaten
+                    Case TAG_Projektdaten 'Projektdaten
                         Dim CTRL As UserControl_02_Projektdaten
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 3 'Standort
+                    Case TAG_StandortEigenschaften 'Standort
                         Dim CTRL As UserControl_03_Standort
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 4 'GebäudeInfo
+                    Case TAG_Gebaeudeinfo 'GebäudeInfo
                         Dim CTRL As UserControl_04_Gebaeudeinfo
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 6 'Fassade
+                    Case TAG_Fassade 'Fassade
                         Dim CTRL As UserControl_05_Fassade
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 7 'Mikroklima
+                    Case TAG_Mikroklima 'Mikroklima
                         Dim CTRL As UserControl_06_Mikroklima
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 8 'Aussenlärmsituation
+                    Case TAG_Aussenlaermsituation 'Aussenlärmsituation
                         Dim CTRL As UserControl_07_Aussenlaermsituation
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 10 'Fensterinfo1
+                    Case TAG_Fensterinfo1 'Fensterinfo1
                         Dim CTRL As UserControl_08_Fensterinfo1
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 11 'Rahmeninfo1
+                    Case TAG_Rahmeninfo1 'Rahmeninfo1
                         Dim CTRL As UserControl_09_Rahmeninfo1
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 12 'Rahmenanteil
+                    Case TAG_Rahmeninfo2 'Rahmenanteil
                         Dim CTRL As UserControl_10_Rahmenanteil
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 13 'Verglasungsinfo1
+                    Case TAG_Verglasungsinfo1 'Verglasungsinfo1
                         Dim CTRL As UserControl_11_Verglasungsinfo1
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 15 'Einbauinfo1
+                    Case TAG_Einbauinfo1 'Einbauinfo1
                         Dim CTRL As UserControl_13_Einbauinfo1
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 16 'Rollladenkasten
+                    Case TAG_Rollladenkasten 'Rollladenkasten
                         Dim CTRL As UserControl_14_Rollladenkasten
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
-                    Case 17 'Austauschfenster
+                    Case TAG_Referenzfenster 'Austauschfenster
                         Dim CTRL As UserControl_15_Austauschfenster
                         CTRL = Panel_Anzeige.Controls(0)
                         CTRL.Save_Var()
@@ -574,9 +574,9 @@ Partial Public Class Form_Haupt
     Private Sub ReferenzfensterWählenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenzfensterWählenToolStripMenuItem.Click
         Dim CTRL As UserControl_15_Austauschfenster
         If Dialog_AustauschRefFenster.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' Only the replacement-window view (tag 17) is refreshed on screen, with bLoad held
-            ' True during the refresh. The results are recomputed whatever node is selected.
-            If CByte(TreeView_Navi.SelectedNode.Tag) = 17 Then
+            ' Only the replacement-window view is refreshed on screen, with bLoad held True during
+            ' the refresh. The results are recomputed whatever node is selected.
+            If CByte(TreeView_Navi.SelectedNode.Tag) = TAG_Referenzfenster Then
                 CTRL = Panel_Anzeige.Controls(0)
                 CTRL.bLoad = True
                 CTRL.Update_Anzeige_Referenzfenster()

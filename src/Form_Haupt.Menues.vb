@@ -153,8 +153,8 @@ Partial Public Class Form_Haupt
             Untermenue_Bearbeiten_NeueFassade.Enabled = True
             TN = TreeView_Navi.SelectedNode
 
-            ' A node with no tag, or a nord/ost/sued/west tag, only allows a new facade.
-            If TN.Tag = Nothing Or TN.Tag = Baukoerper.Bk_Snord.nord Or TN.Tag = Baukoerper.Bk_Snord.ost Or TN.Tag = Baukoerper.Bk_Snord.sued Or TN.Tag = Baukoerper.Bk_Snord.west Then
+            ' A node with no tag, or a project-level tag, only allows a new facade.
+            If TN.Tag = Nothing Or TN.Tag = TAG_Projekt Or TN.Tag = TAG_Projektdaten Or TN.Tag = TAG_StandortEigenschaften Or TN.Tag = TAG_Gebaeudeinfo Then
                 Untermenue_Bearbeiten_Fassadeduplizieren.Enabled = False
                 Untermenue_Bearbeiten_FassadeLoeschen.Enabled = False
                 Untermenue_Bearbeiten_NeuesFenster.Enabled = False
@@ -164,7 +164,7 @@ Partial Public Class Form_Haupt
                 Untermenue_Bearbeiten_FensterKopieren.Enabled = False
                 Untermenue_Bearbeiten_FensterLoeschen.Enabled = False
 
-            ElseIf TN.Tag = Baukoerper.Bk_Snord.nordN Or TN.Tag = Baukoerper.Bk_Snord.ostN Or TN.Tag = Baukoerper.Bk_Snord.suedN Or TN.Tag = Baukoerper.Bk_Snord.westN Then
+            ElseIf TN.Tag = TAG_Fassaden Or TN.Tag = TAG_Fassade Or TN.Tag = TAG_Mikroklima Or TN.Tag = TAG_Aussenlaermsituation Then
                 Untermenue_Bearbeiten_Fassadeduplizieren.Enabled = True
                 Untermenue_Bearbeiten_FassadeLoeschen.Enabled = True
                 Untermenue_Bearbeiten_NeuesFenster.Enabled = True
@@ -173,8 +173,8 @@ Partial Public Class Form_Haupt
                 Untermenue_Bearbeiten_FensterDuplizieren.Enabled = False
                 Untermenue_Bearbeiten_FensterKopieren.Enabled = False
                 Untermenue_Bearbeiten_FensterLoeschen.Enabled = False
-            ElseIf TN.Tag = Baukoerper.Bk_Snord.nordF Or TN.Tag = Baukoerper.Bk_Snord.ostF Or TN.Tag = Baukoerper.Bk_Snord.suedF Or TN.Tag = Baukoerper.Bk_Snord.westF Or _
-                    TN.Tag = Baukoerper.Bk_Snord.DT_ost Or TN.Tag = Baukoerper.Bk_Snord.DT_sued Or TN.Tag = Baukoerper.Bk_Snord.DT_west Then
+            ElseIf TN.Tag = TAG_Fenster Or TN.Tag = TAG_Fensterinfo1 Or TN.Tag = TAG_Rahmeninfo1 Or TN.Tag = TAG_Rahmeninfo2 Or _
+                    TN.Tag = TAG_Verglasungsinfo1 Or TN.Tag = TAG_Einbauinfo1 Or TN.Tag = TAG_Rollladenkasten Then
                 Untermenue_Bearbeiten_Fassadeduplizieren.Enabled = True
                 Untermenue_Bearbeiten_FassadeLoeschen.Enabled = True
                 Untermenue_Bearbeiten_NeuesFenster.Enabled = True

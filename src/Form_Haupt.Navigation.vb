@@ -1,30 +1,6 @@
 Partial Public Class Form_Haupt
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Sorts the node Tags into the groups of Hauptmenue_Bearbeiten_Paint: project (nord … west),
-    ''' facade (nordN … westN) and window (nordF … DT_west). TAG_Referenzfenster has no name left.
-    ''' </summary>
-    Private Class Baukoerper
-        Public Enum Bk_Snord As Byte
-            nord = TAG_Projekt
-            ost = TAG_Projektdaten
-            sued = TAG_StandortEigenschaften
-            west = TAG_Gebaeudeinfo
-            nordN = TAG_Fassaden
-            ostN = TAG_Fassade
-            suedN = TAG_Mikroklima
-            westN = TAG_Aussenlaermsituation
-            nordF = TAG_Fenster
-            ostF = TAG_Fensterinfo1
-            suedF = TAG_Rahmeninfo1
-            westF = TAG_Rahmeninfo2
-            DT_ost = TAG_Verglasungsinfo1
-            DT_sued = TAG_Einbauinfo1
-            DT_west = TAG_Rollladenkasten
-        End Enum
-    End Class
-
 #Region "TreeView"
 
     Public Sub Create_TreeView()
