@@ -246,10 +246,10 @@ Partial Public Class Form_Haupt
                     ' Page 1 is the title and facade pages are 2 to a + 1.
                     If PrintDocument1.PrinterSettings.FromPage <= a + 1 Then 'Fassaden Drucken
                         iPage = PrintDocument1.PrinterSettings.FromPage
-                        ' PrintNr 4 steps to the next facade before it prints.
+                        ' bPrint_Fassade steps to the next facade before it prints.
                         Print_Fassade = (PrintDocument1.PrinterSettings.FromPage - 2) * 6 - 1
                         Print_Fenster = -1
-                        PrintNr = 4
+                        PrintNr = bPrint_Fassade
                         iSeiteAbschluss = 0
                     Else
                         ' Window pages start after the facade pages. Each window takes two pages,
@@ -260,16 +260,16 @@ Partial Public Class Form_Haupt
                                 If a = PrintDocument1.PrinterSettings.FromPage Then '1. Seite drucken
                                     iPage = PrintDocument1.PrinterSettings.FromPage
                                     Print_Fassade = i1
-                                    ' PrintNr 1 steps to the next window before it prints.
+                                    ' bPrint_Fenster_Seite1 steps to the next window before it prints.
                                     Print_Fenster = i2 - 1
-                                    PrintNr = 1
+                                    PrintNr = bPrint_Fenster_Seite1
                                     iSeiteAbschluss = 0
                                     Exit Sub
                                 ElseIf a + 1 = PrintDocument1.PrinterSettings.FromPage Then '2. Seite Drucken
                                     iPage = PrintDocument1.PrinterSettings.FromPage
                                     Print_Fassade = i1
                                     Print_Fenster = i2
-                                    PrintNr = 2
+                                    PrintNr = bPrint_Fenster_Seite2
                                     iSeiteAbschluss = 0
                                     Exit Sub
                                 End If
@@ -281,7 +281,7 @@ Partial Public Class Form_Haupt
                         iPage = PrintDocument1.PrinterSettings.FromPage
                         Print_Fassade = 0
                         Print_Fenster = 0
-                        PrintNr = 5
+                        PrintNr = bPrint_Abschluss
                         iSeiteAbschluss = 0
                     End If
                 End If
@@ -366,7 +366,7 @@ Partial Public Class Form_Haupt
         Modul_Print.hPage = area.Height
 
         If iPage >= 2 Then
-            If PrintNr = 5 Then
+            If PrintNr = bPrint_Abschluss Then
                 If PrintDocument1.PrinterSettings.ToPage >= iPage And PrintDocument1.PrinterSettings.FromPage <= iPage Then
                     Print_Abschluss_Seite(g, False)
                 End If
@@ -374,13 +374,13 @@ Partial Public Class Form_Haupt
                 ' therefore ends only if they are moved elsewhere past the last window of the last
                 ' facade, or when ToPage is reached.
                 If Projekt.Fassade.Length - 1 <= Print_Fassade And Projekt.Fassade(Projekt.Fassade.Length - 1).Fenster.Length - 1 < Print_Fenster Then
-                    PrintNr = 6
+                    PrintNr = bPrint_Ende
                 End If
                 iPage = iPage + 1
             End If
 
-            If PrintNr = 2 Or PrintNr = 1 Then 'Fenster drucken
-                If PrintNr = 2 Then 'zweite seite Fenster aus der Fehlerliste
+            If PrintNr = bPrint_Fenster_Seite2 Or PrintNr = bPrint_Fenster_Seite1 Then 'Fenster drucken
+                If PrintNr = bPrint_Fenster_Seite2 Then 'zweite seite Fenster aus der Fehlerliste
                     If PrintDocument1.PrinterSettings.ToPage >= iPage And PrintDocument1.PrinterSettings.FromPage <= iPage Then
                         Print_Fenster_Seite2(g, Print_Fassade, Print_Fenster)
                     End If
@@ -389,31 +389,31 @@ Partial Public Class Form_Haupt
                     ' window, go to the summary pages starting from the first window.
                     If Print_Fenster + 1 > Projekt.Fassade(Print_Fassade).Fenster.Length - 1 Then 'neues Fenster bzw. neue Fassade
                         If Print_Fassade + 1 > Projekt.Fassade.Length - 1 Then
-                            PrintNr = 5
+                            PrintNr = bPrint_Abschluss
                             Print_Fassade = 0
                             Print_Fenster = 0
                         Else
                             Print_Fassade = Print_Fassade + 1
                             Print_Fenster = -1
-                            PrintNr = 1
+                            PrintNr = bPrint_Fenster_Seite1
                         End If
                     Else
-                        PrintNr = 1
+                        PrintNr = bPrint_Fenster_Seite1
                     End If
                     iPage = iPage + 1
-                ElseIf PrintNr = 1 Then 'erste seite Fenster aus der Fehlerliste
+                ElseIf PrintNr = bPrint_Fenster_Seite1 Then 'erste seite Fenster aus der Fehlerliste
                     If Print_Fenster + 1 <= Projekt.Fassade(Print_Fassade).Fenster.Length - 1 Then
                         Print_Fenster = Print_Fenster + 1
                         If PrintDocument1.PrinterSettings.ToPage >= iPage And PrintDocument1.PrinterSettings.FromPage <= iPage Then
                             Print_Fenster_Seite1(g, Print_Fassade, Print_Fenster)
                         End If
-                        PrintNr = 2
+                        PrintNr = bPrint_Fenster_Seite2
                     End If
                     iPage = iPage + 1
                 End If
             End If
 
-            If PrintNr = 4 Then 'Fassade drucken
+            If PrintNr = bPrint_Fassade Then 'Fassade drucken
                 If Print_Fassade + 1 <= Projekt.Fassade.Length - 1 Then
                     Print_Fassade = Print_Fassade + 1
                     Print_Fenster = -1
@@ -426,7 +426,7 @@ Partial Public Class Form_Haupt
                     ' Last facade reached, so windows follow. Print_Fenster is still -1, so the
                     ' first window printed is index 0.
                     If Print_Fassade + 1 > Projekt.Fassade.Length - 1 Then
-                        PrintNr = 1
+                        PrintNr = bPrint_Fenster_Seite1
                         Print_Fassade = 0
                     End If
                 End If
@@ -440,12 +440,12 @@ Partial Public Class Form_Haupt
             If PrintDocument1.PrinterSettings.ToPage >= 1 And PrintDocument1.PrinterSettings.FromPage <= iPage Then
                 Print_Seite1(g, 1)
             End If
-            PrintNr = 4
+            PrintNr = bPrint_Fassade
             iPage = iPage + 1
         End If
 
         ' Stops at ToPage or once the summary pages report completion (state 6).
-        If iPage <= PrintDocument1.PrinterSettings.ToPage And PrintNr <> 6 Then
+        If iPage <= PrintDocument1.PrinterSettings.ToPage And PrintNr <> bPrint_Ende Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -557,12 +557,12 @@ Partial Public Class Form_Haupt
                 Print_Abschluss_Seite(g, True)
             End If
             If Projekt.Fassade.Length - 1 <= Print_Fassade And Projekt.Fassade(Projekt.Fassade.Length - 1).Fenster.Length - 1 < Print_Fenster Then
-                PrintNr = 6
+                PrintNr = bPrint_Ende
             End If
         End If
 
         ' Unlike PrintDocument1, iPage is raised only when another page follows.
-        If iPage + 1 <= PrintDocument2.PrinterSettings.ToPage And PrintNr <> 6 Then
+        If iPage + 1 <= PrintDocument2.PrinterSettings.ToPage And PrintNr <> bPrint_Ende Then
             iPage = iPage + 1
             e.HasMorePages = True
         Else
