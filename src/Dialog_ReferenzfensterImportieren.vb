@@ -26,7 +26,7 @@ Public Class Dialog_ReferenzfensterImportieren
 
                 ' Replaces any earlier list, and the closing line is appended even when the import
                 ' returns no text.
-                TB_Fehlerliste.Text = Projektdaten_XLS_einlesen(OpenFileDialog_Import.FileName) & ControlChars.NewLine & "-----   Import abgeschlossen   -----"
+                TB_Fehlerliste.Text = Referenzfenster_XLS_einlesen(OpenFileDialog_Import.FileName) & ControlChars.NewLine & "-----   Import abgeschlossen   -----"
             Else
                 MsgBox(OpenFileDialog_Import.FileName)
             End If

@@ -1,15 +1,12 @@
 Module Module_XLS
 
 
-    Public Function Projektdaten_XLS_einlesen(ByVal xlsPfad As String) As String
-        '--+-------------------+
-        '--| PROJEKT EINLESEN  |
-        '--+-------------------+
+    Public Function Referenzfenster_XLS_einlesen(ByVal xlsPfad As String) As String
+        '--+---------------------------+
+        '--| REFERENZFENSTER EINLESEN  |
+        '--+---------------------------+
         Dim result As String = ""
 
-
-        Dim XLSPfadSplit() As String = Split(xlsPfad, "\")
-        Dim XLSName As String = Split(XLSPfadSplit(XLSPfadSplit.Length - 1), ".")(0)
 
         Dim XLSBlatt_exists As Boolean = False
 
@@ -42,7 +39,7 @@ Module Module_XLS
             For i As Integer = 2 To maxRow
 
                 Dim REFERENZ_Fenster_temp As REFERENZ_Fenster_DATA = New REFERENZ_Fenster_DATA
-                Dim TEMP_variable_EINLESEN_ERFOLGREICH As Boolean = False
+                Dim bZeileFehlerhaft As Boolean = False
 
                 If IsNothing(ws_Rfenster.Cells(i, 1).value) = False Then REFERENZ_Fenster_temp.Bezeichnung = ws_Rfenster.Cells(i, 1).value
                 If IsNothing(ws_Rfenster.Cells(i, 2).value) = False Then
@@ -50,11 +47,11 @@ Module Module_XLS
                         Case "Weichholz", "Hartholz", "Kunststoff", "Aluminium", "Holz-Aluminium", "Verbundrahmen"
                             REFERENZ_Fenster_temp.R_Werkstoff = Get_Const_R_Rahmenwerkstoff(ws_Rfenster.Cells(i, 2).value)
                         Case Else
-                            TEMP_variable_EINLESEN_ERFOLGREICH = True
+                            bZeileFehlerhaft = True
                             result &= REFERENZ_Fenster_temp.Bezeichnung & ": Der Rahmenwerkstoff konnte keiner Vorgabe zugeordnet werden." & vbCrLf
                     End Select
                 Else
-                    TEMP_variable_EINLESEN_ERFOLGREICH = True
+                    bZeileFehlerhaft = True
                     result &= REFERENZ_Fenster_temp.Bezeichnung & ": Der Rahmenwerkstoff konnte keiner Vorgabe zugeordnet werden." & vbCrLf
                 End If
                 If IsNothing(ws_Rfenster.Cells(i, 3).value) = False Then
@@ -69,7 +66,7 @@ Module Module_XLS
                             REFERENZ_Fenster_temp.R_Uf = ws_Rfenster.Cells(i, 3).value
                         End If
                     Else
-                        TEMP_variable_EINLESEN_ERFOLGREICH = True
+                        bZeileFehlerhaft = True
                         result &= REFERENZ_Fenster_temp.Bezeichnung & ": Der U-Wert des Rahmenprofils konnte nicht eingelesen werden." & vbCrLf
                     End If
                 End If
@@ -85,7 +82,7 @@ Module Module_XLS
                             REFERENZ_Fenster_temp.V_Ug = ws_Rfenster.Cells(i, 4).value.ToString()
                         End If
                     Else
-                        TEMP_variable_EINLESEN_ERFOLGREICH = True
+                        bZeileFehlerhaft = True
                         result &= REFERENZ_Fenster_temp.Bezeichnung & ": Der U-Wert der Verglasung konnte nicht eingelesen werden." & vbCrLf
                     End If
                 End If
@@ -101,7 +98,7 @@ Module Module_XLS
                             REFERENZ_Fenster_temp.V_g = ws_Rfenster.Cells(i, 5).value.ToString()
                         End If
                     Else
-                        TEMP_variable_EINLESEN_ERFOLGREICH = True
+                        bZeileFehlerhaft = True
                         result &= REFERENZ_Fenster_temp.Bezeichnung & ": Der Gesamtenergiedurchlassgrad der Verglasung konnte nicht eingelesen werden." & vbCrLf
                     End If
                 End If
@@ -117,7 +114,7 @@ Module Module_XLS
                             REFERENZ_Fenster_temp.V_Psi = ws_Rfenster.Cells(i, 6).value.ToString()
                         End If
                     Else
-                        TEMP_variable_EINLESEN_ERFOLGREICH = True
+                        bZeileFehlerhaft = True
                         result &= REFERENZ_Fenster_temp.Bezeichnung & ": Der lineare Wärmedurchlasskoeffizient des Abstandhalters konnte nicht eingelesen werden." & vbCrLf
                     End If
                 End If
@@ -133,12 +130,12 @@ Module Module_XLS
                             REFERENZ_Fenster_temp.P_Durchlasswiderstand = ws_Rfenster.Cells(i, 7).value.ToString()
                         End If
                     Else
-                        TEMP_variable_EINLESEN_ERFOLGREICH = True
+                        bZeileFehlerhaft = True
                         result &= REFERENZ_Fenster_temp.Bezeichnung & ": Der Wärmedurchlasswiderstand der opaken Füllung konnte nicht eingelesen werden." & vbCrLf
                     End If
                 End If
 
-                If TEMP_variable_EINLESEN_ERFOLGREICH = True Then
+                If bZeileFehlerhaft = True Then
                     result &= "*** Das Referenzfenster " & REFERENZ_Fenster_temp.Bezeichnung & " wurde nicht eingelesen! ***" & vbNewLine
                 Else
                     Dim n As Integer = 0
@@ -157,7 +154,7 @@ Module Module_XLS
         app_XLS.ActiveWorkbook.Close(SaveChanges:=False)
 
 
-        Projektdaten_XLS_einlesen = result
+        Referenzfenster_XLS_einlesen = result
     End Function
 
 

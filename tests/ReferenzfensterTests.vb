@@ -9,7 +9,7 @@ Public Class ReferenzfensterTests
         Haupt()
         Referenz_einlesen()
         Dim n As Integer = REFERENZ_Fenster.Length
-        Dim Meldung As String = Projektdaten_XLS_einlesen(Datei("Referenzfenster_Import.xlsx"))
+        Dim Meldung As String = Referenzfenster_XLS_einlesen(Datei("Referenzfenster_Import.xlsx"))
         Assert.Equal(n + 3, REFERENZ_Fenster.Length)
         Assert.Equal("Kunststofffenster 2005", REFERENZ_Fenster(n + 1).Bezeichnung)
         Assert.Equal(1.1F, REFERENZ_Fenster(n + 1).V_Ug)
@@ -27,10 +27,10 @@ Public Class ReferenzfensterTests
                                Gemeldet = True
                                M.Close()
                            End Sub, "Fehlermeldung")
-        Assert.Equal("", Projektdaten_XLS_einlesen(Datei("Ohne_Referenzfenster.xlsx")))
+        Assert.Equal("", Referenzfenster_XLS_einlesen(Datei("Ohne_Referenzfenster.xlsx")))
         Assert.True(Gemeldet)
         Assert.Equal(1, REFERENZ_Fenster.Length)
-        Assert.Equal("", Projektdaten_XLS_einlesen(Datei("Leeres_Blatt_Referenzfenster.xlsx")))
+        Assert.Equal("", Referenzfenster_XLS_einlesen(Datei("Leeres_Blatt_Referenzfenster.xlsx")))
         Assert.Equal(1, REFERENZ_Fenster.Length)
     End Sub
 
@@ -73,7 +73,7 @@ Public Class ReferenzfensterTests
     Public Sub Importiertes_Referenzfenster_fuer_alle_ersetzt_die_Austauschergebnisse()
         Dim F As Form_Haupt = Demo()
         Referenz_einlesen()
-        Projektdaten_XLS_einlesen(Datei("Referenzfenster_Import.xlsx"))
+        Referenzfenster_XLS_einlesen(Datei("Referenzfenster_Import.xlsx"))
         Zeige(F.TreeView_Navi.Nodes(0).Nodes(3).Nodes(2).Nodes(6))
         Dim Uw_Aus As String = F.Label_Erg_Uw_Aus.Text
         BeiDialog(Of Dialog_AustauschRefFenster)(Sub(D)
