@@ -22,10 +22,9 @@ Module Modul_Koordinaten
     Public Function GK2Pixel(ByVal gkPoint As PointF) As System.Drawing.Point
 
         Dim PX As Integer, PY As Integer
-        Dim mvq As Double = 1
 
-        PX = CInt(PX_A * mvq + q_Pixel_GK() * Math.Sin(alpha_Pixel_GK()) * (gkPoint.X - GKR_A) + q_Pixel_GK() * Math.Cos(alpha_Pixel_GK()) * (gkPoint.Y - GKH_A))
-        PY = CInt(PY_A * mvq + q_Pixel_GK() * Math.Cos(alpha_Pixel_GK()) * (gkPoint.X - GKR_A) - q_Pixel_GK() * Math.Sin(alpha_Pixel_GK()) * (gkPoint.Y - GKH_A))
+        PX = CInt(PX_A + q_Pixel_GK() * Math.Sin(alpha_Pixel_GK()) * (gkPoint.X - GKR_A) + q_Pixel_GK() * Math.Cos(alpha_Pixel_GK()) * (gkPoint.Y - GKH_A))
+        PY = CInt(PY_A + q_Pixel_GK() * Math.Cos(alpha_Pixel_GK()) * (gkPoint.X - GKR_A) - q_Pixel_GK() * Math.Sin(alpha_Pixel_GK()) * (gkPoint.Y - GKH_A))
 
         Dim RetPixel As Point
         RetPixel.X = PX
@@ -41,9 +40,8 @@ Module Modul_Koordinaten
     Public Function Pixel2GK(ByVal pixelPoint As Point) As PointF
 
         Dim Rechtswert As Double, Hochwert As Double
-        Dim mvq As Double = 1
-        Hochwert = (GKH_A + q_GK_pixel() * Math.Sin(alpha_GK_Pixel()) * (pixelPoint.Y - PY_A * mvq) + q_GK_pixel() * Math.Cos(alpha_GK_Pixel()) * (pixelPoint.X - PX_A * mvq)) * 100 / 100
-        Rechtswert = (GKR_A + q_GK_pixel() * Math.Cos(alpha_GK_Pixel()) * (pixelPoint.Y - PY_A * mvq) - q_GK_pixel() * Math.Sin(alpha_GK_Pixel()) * (pixelPoint.X - PX_A * mvq)) * 100 / 100
+        Hochwert = (GKH_A + q_GK_pixel() * Math.Sin(alpha_GK_Pixel()) * (pixelPoint.Y - PY_A) + q_GK_pixel() * Math.Cos(alpha_GK_Pixel()) * (pixelPoint.X - PX_A))
+        Rechtswert = (GKR_A + q_GK_pixel() * Math.Cos(alpha_GK_Pixel()) * (pixelPoint.Y - PY_A) - q_GK_pixel() * Math.Sin(alpha_GK_Pixel()) * (pixelPoint.X - PX_A))
 
         Dim RetGK As PointF
         ' Rounds to whole centimetres. CInt stays in range because a northing near 5.9e6 times 100
@@ -57,28 +55,24 @@ Module Modul_Koordinaten
 
     Private Function q_GK_pixel() As Double
 
-        Dim mvq As Double = 1
         Return 222.51755270029432
 
     End Function
 
     Private Function alpha_GK_Pixel() As Double
 
-        Dim mvq As Double = 1
         Return -1.5064578437763592
 
     End Function
 
     Private Function q_Pixel_GK() As Double
 
-        Dim mvq As Double = 1
         Return 0.004494027495201179
 
     End Function
 
     Private Function alpha_Pixel_GK() As Double
 
-        Dim mvq As Double = 1
         Return 1.506457843776359
 
     End Function
@@ -152,7 +146,7 @@ Module Modul_Koordinaten
         es2 = 0.006719219
         alpha = 6398787.0
 
-        Dim geom As Single, cosq2 As Single, cosn2 As Single, radiusL As Single, sinX As Single, dX As Single
+        Dim geom As Single, cosq2 As Single, cosn2 As Single, radiusL As Single, tanX As Single, dX As Single
         Dim a As Single
         'ellipsoidischer Meridian
         geom = geoX / rho
@@ -162,14 +156,13 @@ Module Modul_Koordinaten
         'Querkrümmung
         radiusL = CSng(alpha / Math.Sqrt(1 + cosn2))
 
-        ' Holds the tangent of the latitude, not its sine.
-        sinX = CSng(Math.Sin(geom) / Math.Cos(geom))
+        tanX = CSng(Math.Sin(geom) / Math.Cos(geom))
         dX = geoY - mq2 * 3
 
         a = cosq2 * dX / rho
 
         ' Entzerrung meridianstreifenbezogener Hochwerte y
-        gkr = a * radiusL + a * a * a * radiusL * (1 - sinX * sinX + cosn2) / 6 + a * a * a * a * a * radiusL * (5 - 18 * sinX * sinX + sinX * sinX * sinX * sinX) / 120
+        gkr = a * radiusL + a * a * a * radiusL * (1 - tanX * tanX + cosn2) / 6 + a * a * a * a * a * radiusL * (5 - 18 * tanX * tanX + tanX * tanX * tanX * tanX) / 120
 
         '	entzerrung meridianstreifenbezogener Rechtswerte x
         gkh = CSng(beta1 * geoX - beta2 * Math.Sin(2 * geom) + beta3 * Math.Sin(4 * geom) - beta4 * Math.Sin(6 * geom) + beta5 * Math.Sin(8 * geom))
@@ -180,7 +173,7 @@ Module Modul_Koordinaten
         RetGK.X = gkr + mq2 * 1000000 + 500000
 
         'Hochwertvergrößerung
-        RetGK.Y = gkh + a * a * sinX * radiusL / 2 + a * a * a * a * sinX * radiusL * (5 - sinX * sinX + 9 * cosn2) / 24
+        RetGK.Y = gkh + a * a * tanX * radiusL / 2 + a * a * a * a * tanX * radiusL * (5 - tanX * tanX + 9 * cosn2) / 24
         Return RetGK
 
     End Function
