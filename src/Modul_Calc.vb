@@ -139,7 +139,6 @@ Module Modul_Calc
         Dim Anteil As Single = 0
         Fl_Element = Get_Flaeche_Element(iFassade, iFenster, bReferenz)
         If Fl_Element > 0 Then Anteil = Get_Flaeche_Paneel(iFassade, iFenster, bReferenz) * 100 / Fl_Element
-        Anteil = Anteil
         Return Anteil
     End Function
 
@@ -1744,7 +1743,7 @@ Module Modul_Calc
     ''' </summary>
     Function Get_Flaeche_Rollladenkasten(ByVal iFassade As Integer, ByVal iFenster As Integer, ByVal bReferenz As Boolean) As Single
 
-        Dim RA_Breite, Hoehe, Flaeche, RA_Hoehe As Single
+        Dim RA_Breite, Hoehe, Breite, RA_Hoehe As Single
         Dim i, j As Integer
         i = iFassade : j = iFenster
 
@@ -1754,7 +1753,7 @@ Module Modul_Calc
 
             RA_Breite = Projekt.Fassade(i).Fenster(j).Rahmenanteil.b1 + Projekt.Fassade(i).Fenster(j).Rahmenanteil.b2 + Projekt.Fassade(i).Fenster(j).Rahmenanteil.RV_Seite_h1 + Projekt.Fassade(i).Fenster(j).Rahmenanteil.RV_Seite_h2
             RA_Hoehe = 0
-            Flaeche = 0
+            Breite = 0
 
             ' For reference windows, RL_VonBestand keeps the existing height. Otherwise RL_Typ 1
             ' uses RL_Hoehe and any other type gives 0. The width follows the existing geometry
@@ -1771,14 +1770,12 @@ Module Modul_Calc
                 End If
 
                 If Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Geometrie = 1 Then
-                    ' Flaeche holds a width in mm here; its product with the height in mm is
-                    ' divided by 1,000,000.
-                    Flaeche = RA_Breite
+                    Breite = RA_Breite
                 Else
-                    Flaeche = Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.b1 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.b2 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.RV_Seite_h1 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.RV_Seite_h2
+                    Breite = Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.b1 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.b2 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.RV_Seite_h1 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.RV_Seite_h2
                 End If
 
-                Return RA_Hoehe * Flaeche / 1000000
+                Return RA_Hoehe * Breite / 1000000
 
             Else
                 Return Hoehe * (Projekt.Fassade(i).Fenster(j).Rahmenanteil.b1 + Projekt.Fassade(i).Fenster(j).Rahmenanteil.b2 + Projekt.Fassade(i).Fenster(j).Rahmenanteil.RV_Seite_h1 + Projekt.Fassade(i).Fenster(j).Rahmenanteil.RV_Seite_h2) / 1000000
@@ -1916,17 +1913,17 @@ Module Modul_Calc
         W_Verlust = Get_Heizgradtagszahl() * (1 + (Projekt.GebaeudeInfo.SollTemperaturen - 20) * 0.06)
 
         Dim f_Solarstrahlung As Integer
-        Dim f_Sonnenschutzvorrichtung As Single
+        Dim f_Ausnutzungsgrad As Single
         Dim Anteil_Rahm As Single
         Dim UWxFlaeche, Uw, F As Single
-        Dim Ur, Rollladenflaeche, Ug_effektiv, Lueftung_S As Single
+        Dim Ur, UrxFlaeche, g_effektiv, Lueftung_S As Single
         Dim i, j As Integer
 
-        f_Sonnenschutzvorrichtung = 0
+        f_Ausnutzungsgrad = 0
         ' With the option off, the utilization factor stays 0, which removes the whole gain term.
         If Form_Haupt.RB_mitSolargewinne.Checked Then
             ' Solargewinne werden nur mit Ausnutzungsgrad berücksichtigt
-            f_Sonnenschutzvorrichtung = Get_Ausnutzungsgrad()
+            f_Ausnutzungsgrad = Get_Ausnutzungsgrad()
         End If
 
         For i = 0 To Projekt.Fassade.Length - 1
@@ -1940,7 +1937,7 @@ Module Modul_Calc
                 If bReferenz Then
                     Ur = Projekt.Fassade(i).Fenster(j).Austauschfenster.RL_Durchgangskoeff
                 End If
-                Rollladenflaeche = Ur * Get_Flaeche_Rollladenkasten(i, j, bReferenz)
+                UrxFlaeche = Ur * Get_Flaeche_Rollladenkasten(i, j, bReferenz)
                 Lueftung_S = 0
                 If Form_Haupt.RB_mitLueftungswaermeverluste.Checked Then
                     ' The default joint factor is 0.1, used for reference windows and for unlisted
@@ -1964,12 +1961,11 @@ Module Modul_Calc
                 f_Solarstrahlung = Get_Solarstrahlung(i, j)
                 F = Get_F(i, j)
 
-                ' Holds the g-value: V_g for reference windows and Get_GEffektiv for existing
-                ' ones.
-                Ug_effektiv = Projekt.Fassade(i).Fenster(j).Austauschfenster.Referenzfenster.V_g
+                ' V_g for reference windows and Get_GEffektiv for existing ones.
+                g_effektiv = Projekt.Fassade(i).Fenster(j).Austauschfenster.Referenzfenster.V_g
                 If Not bReferenz Then
                     ' Bestand
-                    Ug_effektiv = Get_GEffektiv(i, j)
+                    g_effektiv = Get_GEffektiv(i, j)
                 End If
 
 
@@ -1978,7 +1974,7 @@ Module Modul_Calc
                 ' (1 − frame %/100) × radiation × 0.9 × g × shading. Example: 1.5 m² at Uw 1.3 and
                 ' 3500 Kd gives a loss of 163.8. Gain is 0.95 × 1.05 × 270 × 0.9 × 0.5 × 1 ≈
                 ' 121.2, so the net is about 42.6 per window, times Anzahl.
-                Heizwaermebilanz = Heizwaermebilanz + Projekt.Fassade(i).Fenster(j).Fensterinfo.Anzahl * ((UWxFlaeche + Rollladenflaeche + Lueftung_S) * W_Verlust * 0.024 - f_Sonnenschutzvorrichtung * Fl_Element * (1 - Anteil_Rahm / 100) * f_Solarstrahlung * 0.9 * Ug_effektiv * F)
+                Heizwaermebilanz = Heizwaermebilanz + Projekt.Fassade(i).Fenster(j).Fensterinfo.Anzahl * ((UWxFlaeche + UrxFlaeche + Lueftung_S) * W_Verlust * 0.024 - f_Ausnutzungsgrad * Fl_Element * (1 - Anteil_Rahm / 100) * f_Solarstrahlung * 0.9 * g_effektiv * F)
 
 
             Next j
