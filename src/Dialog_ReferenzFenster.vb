@@ -69,9 +69,7 @@ Public Class Dialog_ReferenzFenster
     End Sub
 
     Private Sub ListView_Fenstertyp_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ListView_Fenstertyp.SelectedIndexChanged
-        Dim sSum As Integer
         Dim i As Integer
-        Dim j As Integer
         Dim Speichern As Boolean
 
         ' While editing, a selection change only asks whether to keep the input and then ends edit
@@ -91,10 +89,8 @@ Public Class Dialog_ReferenzFenster
             End If
         Else
             If Me.ListView_Fenstertyp.SelectedItems.Count > 0 Then
-                j = Me.ListView_Fenstertyp.SelectedItems(0).Index
                 i = Me.ListView_Fenstertyp.SelectedItems(0).Tag
                 Call Update_Anzeige_Referenzfenster(i)
-                sSum = Me.ListView_Fenstertyp.SelectedItems.Count
             End If
         End If
 

@@ -6,7 +6,6 @@ Partial Public Class Dialog_Standardeinstellungen
 #Region "Init Dialog, Save und Exit"
     'Variablen abspeichern
     Private Sub Save_Var()
-        Dim i As Byte
 
         ' Every save routine checks bLoad itself, so each one also stays silent when it is called
         ' on its own during loading.

@@ -301,7 +301,6 @@ Partial Public Class Form_Haupt
         Dim AnzFen As Integer = 0
         Dim i As Integer
         Dim j As Integer
-        Dim bbb As Double
 
         If Math.IEEERemainder(Projekt.Fassade.Length, 6) > 0 Then 'Anzahl der Fassadendaten
             AnzFasPage = AnzFasPage + (Projekt.Fassade.Length - Math.IEEERemainder(Projekt.Fassade.Length, 6)) / 6 + 1
@@ -315,7 +314,6 @@ Partial Public Class Form_Haupt
                 AnzFen = AnzFen + 1
             Next j
         Next i
-        bbb = Math.IEEERemainder(AnzFen, 46)
         If Math.IEEERemainder(AnzFen, 46) = 0 Then  'Anzahl seiten für Fenster1+Fenster2
             AnzFasPage = AnzFasPage + AnzFen / 46
         Else
@@ -329,25 +327,23 @@ Partial Public Class Form_Haupt
     ''' 2.
     ''' </summary>
     Private Function Max_Page_2() As Integer
-        Dim AnzFen As Integer = 1
-        Dim j As Integer 'Anzhal der Seiten
+        Dim AnzSeiten As Integer = 1
+        Dim AnzFenster As Integer
         Dim i As Integer
         Dim k As Integer
-        Dim bbb As Double
 
-        j = 0
+        AnzFenster = 0
         For i = 0 To Projekt.Fassade.Length - 1
             For k = 0 To Projekt.Fassade(i).Fenster.Length - 1
-                j = j + 1
+                AnzFenster = AnzFenster + 1
             Next k
         Next i
-        bbb = Math.IEEERemainder(j, 46)
-        If Math.IEEERemainder(j, 46) = 0 Then  'Anzahl seiten für Fenster1+Fenster2
-            AnzFen = AnzFen + j / 46
+        If Math.IEEERemainder(AnzFenster, 46) = 0 Then  'Anzahl seiten für Fenster1+Fenster2
+            AnzSeiten = AnzSeiten + AnzFenster / 46
         Else
-            AnzFen = AnzFen + (j - Math.IEEERemainder(j, 46)) / 46 + 1
+            AnzSeiten = AnzSeiten + (AnzFenster - Math.IEEERemainder(AnzFenster, 46)) / 46 + 1
         End If
-        Max_Page_2 = AnzFen
+        Max_Page_2 = AnzSeiten
     End Function
 
     ''' <summary>

@@ -62,7 +62,7 @@ Partial Public Class UserControl_10_Rahmenanteil
         bLoad = False
 
         '########################################################################################################
-        '   Aktualisiert abh𤡣gige Controls
+        '   Aktualisiert abhängige Controls
         Update_Fenstergroesse()
 
     End Sub
@@ -164,7 +164,7 @@ Partial Public Class UserControl_10_Rahmenanteil
 
 
         '########################################################################################################
-        ' Fl𤡣hen und Lㄷgen ermitteln
+        ' Flächen und Längen ermitteln
         TB_Fl_Element.Text = CInt(Get_Flaeche_Element(iFassade, iFenster, False) * 100) / 100
         ' Rounds to two decimals: 1.2345 becomes 123.45, then 123, then 1.23. CInt rounds halves
         ' to even, not always up.
