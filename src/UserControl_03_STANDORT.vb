@@ -203,7 +203,7 @@ Public Class UserControl_03_Standort
 
             ' Map values are evaluated immediately from the typed coordinates, without waiting for
             ' the page result.
-            Update_Ergebnisse_ohneINET(Geo, 2)
+            Update_Ergebnisse_ohneINET(Geo, KoordGeo)
 
         Catch ex As Exception
             MsgBox("Die Daten können momentan nicht aus dem Internet abgerufen werden.", MsgBoxStyle.OkOnly, "Verbindung")
@@ -238,7 +238,7 @@ Public Class UserControl_03_Standort
                 bild_pos = New Point(iC * 378 + e.X, iR * 499 + e.Y)
                 Geo = GK2Geo((Pixel2GK(bild_pos)))
                 procGeoKoordEingeben(Geo)
-                Update_Ergebnisse_ohneINET(New System.Drawing.PointF(iC * 378 + e.X, iR * 499 + e.Y), 3)
+                Update_Ergebnisse_ohneINET(New System.Drawing.PointF(iC * 378 + e.X, iR * 499 + e.Y), KoordPX)
 
             End If
         Catch ex As Exception
@@ -251,19 +251,15 @@ Public Class UserControl_03_Standort
     ''' </summary>
     Private Sub Update_Ergebnisse_INET()
         Dim dLaengengrad, dBreitengrad As Single
-        Dim GK As PointF
+        Dim Geo As PointF
         Dim strHöhe As String
-        Dim strEle As String
 
         Label_INET_Strasse.Text = WebBrowser1.Document.GetElementById("address").GetAttribute("value")
         Label_INET_Ort.Text = WebBrowser1.Document.GetElementById("city").GetAttribute("value")
-        strEle = WebBrowser1.Document.GetElementById("coordinateLat").GetAttribute("value")
         dBreitengrad = CType(WebBrowser1.Document.GetElementById("coordinateLat").GetAttribute("value").Replace(".", ","), Single)
         dLaengengrad = CType(WebBrowser1.Document.GetElementById("coordinateLon").GetAttribute("value").Replace(".", ","), Single)
 
-        ' This point holds latitude and longitude, not Gauss-Krüger values, and is passed on as
-        ' coordinate type 2.
-        GK = New PointF(dBreitengrad, dLaengengrad)
+        Geo = New PointF(dBreitengrad, dLaengengrad)
 
 
         TB_Breitengrad.Text = dBreitengrad
@@ -286,7 +282,7 @@ Public Class UserControl_03_Standort
         ' Only an address lookup triggers the map evaluation here, and only once, because bINET is
         ' cleared right after.
         If bINET = True Then
-            Update_Ergebnisse_ohneINET(GK, 2)
+            Update_Ergebnisse_ohneINET(Geo, KoordGeo)
             bINET = False
         End If
 
@@ -316,15 +312,15 @@ Public Class UserControl_03_Standort
             Me.Button_GK.BackColor = Color.CornflowerBlue
 
             Select Case btKoordType
-                Case 1
+                Case KoordGK
                     GK = Koord
                     Geo = GK2Geo(GK)
                     bildpos = GK2Pixel(GK)
-                Case 2
+                Case KoordGeo
                     Geo = Koord
                     GK = Geo2GK(Geo)
                     bildpos = GK2Pixel(GK)
-                Case 3
+                Case KoordPX
                     bildpos.X = CType(Koord.X, Int32)
                     bildpos.Y = CType(Koord.Y, Int32)
                     GK = Pixel2GK(bildpos)
