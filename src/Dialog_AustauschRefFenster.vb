@@ -47,7 +47,7 @@ Public Class Dialog_AustauschRefFenster
     End Sub
 
     Private Sub Dialog_AustauschRefFenster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Update_Listview()
+        Update_Referenzliste()
     End Sub
 
 #Region "  ComboBox mit Bezeichnungsliste der Referenzfenster füllen "
@@ -56,7 +56,7 @@ Public Class Dialog_AustauschRefFenster
     ''' The list is rebuilt on each Load in the order of REFERENZ_Fenster; if that is Nothing, the
     ''' list stays empty.
     ''' </summary>
-    Private Sub Update_Listview()
+    Private Sub Update_Referenzliste()
 
         ' loeschen der zuvor registrierten Items in der Combobox
         CB_ReferenzTyp.Items.Clear()

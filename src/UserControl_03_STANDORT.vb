@@ -10,7 +10,7 @@ Public Class UserControl_03_Standort
     Private bLoad As Boolean
     Private bINET As Boolean
 
-    Private Sub UserControl_StandortGlobal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UserControl_03_Standort_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Nud As Control
         ' Keeps Save_calc from writing back while Update_Anzeige fills the controls.
         bLoad = True

@@ -2,7 +2,7 @@ Partial Public Class UserControl_10_Rahmenanteil
     Inherits System.Windows.Forms.UserControl
 
 
-    Private Sub UserControl_10_Rahmeninfo2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub UserControl_10_Rahmenanteil_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Stays set until all stored values are in the controls. Calc and Save_calc check it, so
         ' the assignments in Update_Anzeige do not trigger saving.
         bLoad = True

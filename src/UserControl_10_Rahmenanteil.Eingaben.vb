@@ -121,7 +121,7 @@ Partial Public Class UserControl_10_Rahmenanteil
     '----------------------------------------------------------------------------------------------
     '   Rahmenverbreiterung oben
     '----------------------------------------------------------------------------------------------
-    Private Sub CB_RV_Oben_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_Oben.CheckedChanged
+    Private Sub ChB_RV_Oben_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_Oben.CheckedChanged
         ' For shutter box type 3 the top widening may not be switched off. The early exits also
         ' keep the 100/0 reset below from touching its value.
         If Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = 3 And Not ChB_RV_Oben.Checked Then
@@ -150,7 +150,7 @@ Partial Public Class UserControl_10_Rahmenanteil
     '----------------------------------------------------------------------------------------------
     '   Rahmenverbreiterung oben bei h1
     '----------------------------------------------------------------------------------------------
-    Private Sub CB_RV_h1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_h1.CheckedChanged
+    Private Sub ChB_RV_h1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_h1.CheckedChanged
         If Me.ChB_RV_h1.Checked Then
             Me.NUD_RV_h1.Enabled = True
             Me.NUD_RV_h1.Value = 100
@@ -162,7 +162,7 @@ Partial Public Class UserControl_10_Rahmenanteil
     '----------------------------------------------------------------------------------------------
     '   Rahmenverbreiterung unten bei h1
     '----------------------------------------------------------------------------------------------
-    Private Sub CB_RV_unten_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_unten.CheckedChanged
+    Private Sub ChB_RV_unten_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_unten.CheckedChanged
         If Me.ChB_RV_unten.Checked Then
             Me.NUD_RV_unten.Enabled = True
             Me.NUD_RV_unten.Value = 100
@@ -174,7 +174,7 @@ Partial Public Class UserControl_10_Rahmenanteil
     '----------------------------------------------------------------------------------------------
     '   Rahmenverbreiterung oben bei h2
     '----------------------------------------------------------------------------------------------
-    Private Sub CB_RV_h2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_h2.CheckedChanged
+    Private Sub ChB_RV_h2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_h2.CheckedChanged
         If Me.ChB_RV_h2.Checked Then
             Me.NUD_RV_h2.Enabled = True
             Me.NUD_RV_h2.Value = 100

@@ -14,13 +14,13 @@ Public Class UserControl_15_Austauschfenster
     ''' <summary>
     ''' Initialisierung des Steuerelementes: Befüllen der Listview und Textboxen
     ''' </summary>
-    Private Sub UserControl_15_Referenzfenster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub UserControl_15_Austauschfenster_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' The indices are read once, so the panel stays tied to the window that was selected when
         ' it loaded.
         iFassade = Form_Haupt.Get_IX_Fassade(Form_Haupt.TreeView_Navi.SelectedNode)
         iFenster = Form_Haupt.Get_IX_Fenster(iFassade, Form_Haupt.TreeView_Navi.SelectedNode)
         bLoad = True
-        Update_Listview()
+        Update_Referenzliste()
         Update_Anzeige_Austauschfenster()
         ' bLoad must be False again before the handlers are attached, or no user edit would ever
         ' be saved.
@@ -223,7 +223,7 @@ Public Class UserControl_15_Austauschfenster
 #End Region
 
 #Region "Referenzfenster"
-    Private Sub Update_Listview()
+    Private Sub Update_Referenzliste()
         Dim i As Integer
 
         ' Combo indices must match REFERENZ_Fenster indices, because Set_Referenzfenster uses the
@@ -373,7 +373,7 @@ Public Class UserControl_15_Austauschfenster
         Form_Haupt.Update_Calc()
     End Sub
 
-    Private Sub UserControl_15_Referenzfenster_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
+    Private Sub UserControl_15_Austauschfenster_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         ' This runs on both show and hide, so leaving the panel stores its current state.
         Call Save_Var()
     End Sub
@@ -432,7 +432,7 @@ Public Class UserControl_15_Austauschfenster
         Call Update_PBBemassung(NUD_Fenstertyp.Value, PB_Bemassung)
     End Sub
 
-    Private Sub CB_RV_Oben_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_oben.CheckedChanged
+    Private Sub ChB_RV_oben_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_oben.CheckedChanged
         ' With kasten type 3 the top widening cannot be switched off, matching the message.
         ' Re-checking re-enters this handler, which only enables the field and keeps its value.
         If Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = 3 And ChB_RV_oben.Checked = False Then
@@ -454,7 +454,7 @@ Public Class UserControl_15_Austauschfenster
         End If
     End Sub
 
-    Private Sub CB_RV_h1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_h1.CheckedChanged
+    Private Sub ChB_RV_h1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_h1.CheckedChanged
         If ChB_RV_h1.Checked Then
             NUD_RV_h1.Enabled = True
             NUD_RV_h1.Value = 100
@@ -464,7 +464,7 @@ Public Class UserControl_15_Austauschfenster
         End If
     End Sub
 
-    Private Sub CB_RV_unten_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_unten.CheckedChanged
+    Private Sub ChB_RV_unten_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_unten.CheckedChanged
         If ChB_RV_unten.Checked Then
             NUD_RV_unten.Enabled = True
             NUD_RV_unten.Value = 100
@@ -474,7 +474,7 @@ Public Class UserControl_15_Austauschfenster
         End If
     End Sub
 
-    Private Sub CB_RV_h2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_h2.CheckedChanged
+    Private Sub ChB_RV_h2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_h2.CheckedChanged
         If ChB_RV_h2.Checked Then
             NUD_RV_h2.Enabled = True
             NUD_RV_h2.Value = 100
