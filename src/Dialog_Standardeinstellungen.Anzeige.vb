@@ -4,7 +4,7 @@ Partial Public Class Dialog_Standardeinstellungen
     Private Sub Update_Anzeige_A_Fenstertyp()
         ' Only 2 selects the new window type. Every other value falls back to the type of the
         ' existing window.
-        If DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 2 Then
+        If DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_neuerFenstertyp Then
             RB_neuerFenstertyp.Checked = True
         Else
             RB_FenstertypVonBestand.Checked = True

@@ -352,11 +352,11 @@ Partial Public Class Dialog_Standardeinstellungen
         If RB_FenstertypVonBestand.Checked Then
             ' F_Geometrie is 1 while RB_FenstertypVonBestand is checked and 2 otherwise. The type
             ' panel is locked because the geometry is copied.
-            DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 1
+            DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_VonBestand
             Call Set_Bestand_Rahmenanteil()
             Panel_Fenstertyp.Enabled = False
         Else
-            DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 2
+            DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_neuerFenstertyp
             Panel_Fenstertyp.Enabled = True
         End If
     End Sub
@@ -367,11 +367,11 @@ Partial Public Class Dialog_Standardeinstellungen
     ''' </summary>
     Private Sub RB_neuerFenstertyp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_neuerFenstertyp.CheckedChanged
         If RB_FenstertypVonBestand.Checked Then
-            DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 1
+            DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_VonBestand
             Call Set_Bestand_Rahmenanteil()
             Panel_Fenstertyp.Enabled = False
         Else
-            DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 2
+            DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_neuerFenstertyp
             Panel_Fenstertyp.Enabled = True
         End If
     End Sub

@@ -194,9 +194,9 @@ Partial Public Class Dialog_Standardeinstellungen
         If bLoad = False Then
             'Geometrie
             If RB_neuerFenstertyp.Checked = True Then
-                DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 2 '= Neuer Fenstertyp
+                DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_neuerFenstertyp
             ElseIf RB_FenstertypVonBestand.Checked = True Then
-                DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 1 '= Fenstertyp aus Fensteraustausch Modul
+                DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_VonBestand
             End If
             'Rahmenanteil.a etc.
             DEFAULT_Projekt.Fenster.Austauschfenster.F_Rahmenanteil.Fenstertyp = NUD_A_Fenstertyp.Value
@@ -224,9 +224,9 @@ Partial Public Class Dialog_Standardeinstellungen
             ' Code 1 means a top-mounted box and 2 means the box is dropped. If neither is
             ' checked, RL_Typ keeps its old value.
             If RB_A_RL_Aufsatz.Checked = True Then
-                DEFAULT_Projekt.Fenster.Austauschfenster.RL_Typ = 1
+                DEFAULT_Projekt.Fenster.Austauschfenster.RL_Typ = RL_neuAufsatz
             ElseIf RB_A_RL_entfaellt.Checked = True Then
-                DEFAULT_Projekt.Fenster.Austauschfenster.RL_Typ = 2
+                DEFAULT_Projekt.Fenster.Austauschfenster.RL_Typ = RL_entfaellt
             End If
             DEFAULT_Projekt.Fenster.Austauschfenster.RL_Hoehe = NUD_A_RL_Hoehe.Value
             DEFAULT_Projekt.Fenster.Austauschfenster.RL_Durchgangskoeff = NUD_A_RL_Durchgangskoeff.Value
@@ -382,10 +382,10 @@ Partial Public Class Dialog_Standardeinstellungen
     Private Sub CB_Rollladenkasten_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Rollladenkasten.SelectedIndexChanged
         ' Code 4 (top-mounted box) shows the height panel and code 3 (front-mounted shutter) shows
         ' the curtain choice. Every other code hides both.
-        If Get_Const_Rollladenkasten(CB_Rollladenkasten.Text) = 4 Then 'Aufsatz
+        If Get_Const_Rollladenkasten(CB_Rollladenkasten.Text) = RLKAufsatz Then 'Aufsatz
             CB_Vorbau_Behang.Visible = False
             Panel_Hoehe_AufbauRK.Visible = True
-        ElseIf Get_Const_Rollladenkasten(CB_Rollladenkasten.Text) = 3 Then 'Vorbaurollladen
+        ElseIf Get_Const_Rollladenkasten(CB_Rollladenkasten.Text) = RLKVorbau Then 'Vorbaurollladen
             CB_Vorbau_Behang.Visible = True
             Panel_Hoehe_AufbauRK.Visible = False
         Else

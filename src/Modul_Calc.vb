@@ -1747,7 +1747,7 @@ Module Modul_Calc
         Dim i, j As Integer
         i = iFassade : j = iFenster
 
-        If Projekt.Fassade(i).Fenster(j).Rollladen.Rollladenkasten = 4 Then
+        If Projekt.Fassade(i).Fenster(j).Rollladen.Rollladenkasten = RLKAufsatz Then
             '4	Aufsatzrollladenkasten
             Hoehe = Projekt.Fassade(i).Fenster(j).Rollladen.Hohe_AufsatzRK
 
@@ -1762,14 +1762,14 @@ Module Modul_Calc
                 If Projekt.Fassade(i).Fenster(j).Austauschfenster.RL_VonBestand Then
                     RA_Hoehe = Hoehe
                 Else
-                    If Projekt.Fassade(i).Fenster(j).Austauschfenster.RL_Typ = 2 Then
+                    If Projekt.Fassade(i).Fenster(j).Austauschfenster.RL_Typ = RL_entfaellt Then
                         RA_Hoehe = 0
-                    ElseIf Projekt.Fassade(i).Fenster(j).Austauschfenster.RL_Typ = 1 Then
+                    ElseIf Projekt.Fassade(i).Fenster(j).Austauschfenster.RL_Typ = RL_neuAufsatz Then
                         RA_Hoehe = Projekt.Fassade(i).Fenster(j).Austauschfenster.RL_Hoehe
                     End If
                 End If
 
-                If Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Geometrie = 1 Then
+                If Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Geometrie = F_VonBestand Then
                     Breite = RA_Breite
                 Else
                     Breite = Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.b1 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.b2 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.RV_Seite_h1 + Projekt.Fassade(i).Fenster(j).Austauschfenster.F_Rahmenanteil.RV_Seite_h2
@@ -2135,7 +2135,7 @@ Module Modul_Calc
 
 
         tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Rahmenanteil
-        If (bReferenz And Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = 2) Then
+        If (bReferenz And Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = F_neuerFenstertyp) Then
             tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Rahmenanteil
         End If
 
@@ -2168,7 +2168,7 @@ Module Modul_Calc
 
 
         tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Rahmenanteil
-        If (bReferenz And Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = 2) Then
+        If (bReferenz And Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = F_neuerFenstertyp) Then
             tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Rahmenanteil
         End If
 
@@ -2215,7 +2215,7 @@ Module Modul_Calc
         If Not bReferenz Then
             tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Rahmenanteil
         Else
-            If Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = 1 Then
+            If Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = F_VonBestand Then
                 tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Rahmenanteil
             Else
                 tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Rahmenanteil
@@ -2258,7 +2258,7 @@ Module Modul_Calc
         Dim Fenstertyp As Byte
 
         tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Rahmenanteil
-        If (bReferenz And Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = 2) Then
+        If (bReferenz And Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = F_neuerFenstertyp) Then
             tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Rahmenanteil
         End If
 
@@ -2298,7 +2298,7 @@ Module Modul_Calc
 
         Dim tRahmenanteil As Rahmenanteil_DATA
         If bReferenz Then
-            If Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = 1 Then
+            If Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = F_VonBestand Then
                 tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Rahmenanteil
             Else
                 tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Rahmenanteil
@@ -2348,7 +2348,7 @@ Module Modul_Calc
         Dim Fenstertyp As Byte
 
         If bReferenz Then
-            If Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = 1 Then
+            If Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = F_VonBestand Then
                 Rahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Rahmenanteil
             Else
                 Rahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Rahmenanteil
@@ -2395,7 +2395,7 @@ Module Modul_Calc
 
         Dim tRahmenanteil As Rahmenanteil_DATA
         If bReferenz Then
-            If Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = 1 Then
+            If Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Geometrie = F_VonBestand Then
                 tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Rahmenanteil
             Else
                 tRahmenanteil = Projekt.Fassade(iFassade).Fenster(iFenster).Austauschfenster.F_Rahmenanteil

@@ -113,11 +113,11 @@ Module Modul_DEFAULT
 
         DEFAULT_Projekt.Fenster.Rollladen.UWert_AufsatzRK = 2
         DEFAULT_Projekt.Fenster.Rollladen.Hohe_AufsatzRK = 200
-        DEFAULT_Projekt.Fenster.Rollladen.Rollladenkasten = 2
+        DEFAULT_Projekt.Fenster.Rollladen.Rollladenkasten = RLKEinbau
         DEFAULT_Projekt.Fenster.Rollladen.Vorbau_Behang = 1
         DEFAULT_Projekt.Fenster.Rollladen.Bedienung = 1
 
-        DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = 1
+        DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_VonBestand
         DEFAULT_Projekt.Fenster.Austauschfenster.F_Rahmenanteil.a = 100
         DEFAULT_Projekt.Fenster.Austauschfenster.F_Rahmenanteil.b1 = 1230
         DEFAULT_Projekt.Fenster.Austauschfenster.F_Rahmenanteil.b2 = 680
@@ -139,7 +139,7 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Austauschfenster.R_Sprossen_VonBestand = True
         DEFAULT_Projekt.Fenster.Austauschfenster.RL_Durchgangskoeff = 0.85
         DEFAULT_Projekt.Fenster.Austauschfenster.RL_Hoehe = 200
-        DEFAULT_Projekt.Fenster.Austauschfenster.RL_Typ = 2
+        DEFAULT_Projekt.Fenster.Austauschfenster.RL_Typ = RL_entfaellt
         DEFAULT_Projekt.Fenster.Austauschfenster.RL_VonBestand = True
         ' The reference window comes from entry 0 of REFERENZ_Fenster, and the next line then
         ' renames it for the default.

@@ -634,19 +634,19 @@ Module Modul_Print
         Print_Tab(55)
 
         Select Case Projekt.Fassade(iFas).Fenster(iFen).Rollladen.Rollladenkasten
-            Case 1
+            Case RLKohne
                 Print_Text("Am Fenster befindet sich kein Rollladenkasten.", gr, False, 10, "Times New Roman")
                 Print_Zeilenumbruch(10)
 
-            Case 2
+            Case RLKEinbau
                 Print_Text("Am Fenster befindet sich ein Einbau-Rollladenkasten.", gr, False, 10, "Times New Roman")
                 Print_Zeilenumbruch(10)
 
-            Case 3
+            Case RLKVorbau
                 Print_Text("Am Fenster befindet sich ein Vorbau-Rollladenkasten.", gr, False, 10, "Times New Roman")
                 Print_Zeilenumbruch(10)
 
-            Case 4
+            Case RLKAufsatz
                 Print_Text("Am Fenster befindet sich ein Aufsatz-Rollladenkasten mit:", gr, False, 10, "Times New Roman")
                 Print_Zeilenumbruch(10)
                 Print_Tab(55)
@@ -1080,7 +1080,7 @@ Module Modul_Print
         Print_Ueberschrift(gr, 4, "Geometrie:", False)
 
         ' Any F_Geometrie other than 2 reads as taken over from the existing window.
-        If (Projekt.Fassade(Fas).Fenster(Fen).Austauschfenster.F_Geometrie = 2) Then
+        If (Projekt.Fassade(Fas).Fenster(Fen).Austauschfenster.F_Geometrie = F_neuerFenstertyp) Then
             Print_Text("Neuer Fenstertyp", gr, False, 10, "Times New Roman")
         Else
             Print_Text("Von Bestandsfenster übernehmen", gr, False, 10, "Times New Roman")
@@ -1274,22 +1274,22 @@ Module Modul_Print
 
             ' Values other than 1 to 4 print nothing here, but the blank line below still follows.
             Select Case Projekt.Fassade(iFas).Fenster(iFen).Rollladen.Rollladenkasten
-                Case 1
+                Case RLKohne
                     Print_Text("kein", gr, False, 10, "Times New Roman")
                     Print_Text(" Rollladenkasten von Bestand übernehmen.", gr, False, 10, "Times New Roman")
                     Print_Zeilenumbruch(10)
 
-                Case 2
+                Case RLKEinbau
                     Print_Text("Einbau-Rollladenkasten", gr, False, 10, "Times New Roman")
                     Print_Text(" von Bestand übernehmen.", gr, False, 10, "Times New Roman")
                     Print_Zeilenumbruch(10)
 
-                Case 3
+                Case RLKVorbau
                     Print_Text("Vorbau-Rollladenkasten", gr, False, 10, "Times New Roman")
                     Print_Text(" von Bestand übernehmen.", gr, False, 10, "Times New Roman")
                     Print_Zeilenumbruch(10)
 
-                Case 4
+                Case RLKAufsatz
                     Print_Text("Aufsatz-Rollladenkasten", gr, False, 10, "Times New Roman")
                     Print_Text(" von Bestand übernehmen:", gr, False, 10, "Times New Roman")
                     Print_Zeilenumbruch(10)
@@ -1312,7 +1312,7 @@ Module Modul_Print
         Else
 
             ' RL_Typ values other than 1 or 2 print nothing in this block.
-            If (Projekt.Fassade(Fas).Fenster(Fen).Austauschfenster.RL_Typ = 1) Then
+            If (Projekt.Fassade(Fas).Fenster(Fen).Austauschfenster.RL_Typ = RL_neuAufsatz) Then
                 Print_Tab(55)
                 Print_Text("Neuer Aufsatz-Rollladen", gr, False, 10, "Times New Roman")
                 Print_Zeilenumbruch(10)
@@ -1330,7 +1330,7 @@ Module Modul_Print
                 Print_Zeilenumbruch(10)
                 Print_Zeilenumbruch(10)
 
-            ElseIf (Projekt.Fassade(Fas).Fenster(Fen).Austauschfenster.RL_Typ = 2) Then
+            ElseIf (Projekt.Fassade(Fas).Fenster(Fen).Austauschfenster.RL_Typ = RL_entfaellt) Then
                 Print_Tab(55)
                 Print_Text("Rollladen entfällt, Fenster wird größer.", gr, False, 10, "Times New Roman")
                 Print_Zeilenumbruch(10)

@@ -124,7 +124,7 @@ Partial Public Class UserControl_10_Rahmenanteil
     Private Sub ChB_RV_Oben_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChB_RV_Oben.CheckedChanged
         ' For shutter box type 3 the top widening may not be switched off. The early exits also
         ' keep the 100/0 reset below from touching its value.
-        If Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = 3 And Not ChB_RV_Oben.Checked Then
+        If Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = RLKVorbau And Not ChB_RV_Oben.Checked Then
             ' Setting Checked here raises this handler again. The second pass takes the ElseIf
             ' branch and only enables the field, so the entered value is kept rather than reset to
             ' 100.
@@ -132,7 +132,7 @@ Partial Public Class UserControl_10_Rahmenanteil
             Me.NUD_RV_oben.Enabled = True
             MsgBox("Die Rahmenverbreiterung oben muss mindestens die Höhe des Vorbau-Rollladenkastens enthalten!", MsgBoxStyle.OkOnly, "Eingabefehler")
             Exit Sub
-        ElseIf Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = 3 Then
+        ElseIf Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = RLKVorbau Then
             Me.NUD_RV_oben.Enabled = True
             Exit Sub
         End If

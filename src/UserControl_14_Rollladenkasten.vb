@@ -78,13 +78,13 @@ Public Class UserControl_14_Rollladenkasten
 
 
         Select Case Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten
-            Case 1
+            Case RLKohne
                 RB_ohne.Checked = True
-            Case 2
+            Case RLKEinbau
                 RB_Einbau.Checked = True
-            Case 3
+            Case RLKVorbau
                 RB_Vorbau.Checked = True
-            Case 4
+            Case RLKAufsatz
                 RB_Aufsatz.Checked = True
         End Select
 
@@ -129,13 +129,13 @@ Public Class UserControl_14_Rollladenkasten
         ' position is written only for 3, and the U-value only for 4. All other fields keep their
         ' earlier values.
         If RB_ohne.Checked = True Then
-            Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = 1
+            Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = RLKohne
             Projekt.Fassade(I).Fenster(K).Rollladen.Hohe_AufsatzRK = 0
         ElseIf RB_Einbau.Checked = True Then
-            Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = 2
+            Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = RLKEinbau
             Projekt.Fassade(I).Fenster(K).Rollladen.Hohe_AufsatzRK = 0
         ElseIf RB_Vorbau.Checked = True Then
-            Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = 3
+            Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = RLKVorbau
             If RB_Vorbau_BehangAussen.Checked = True Then
                 Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = 2
             Else
@@ -143,7 +143,7 @@ Public Class UserControl_14_Rollladenkasten
             End If
             Projekt.Fassade(I).Fenster(K).Rollladen.Hohe_AufsatzRK = CSng(NUD_Hoehe_RK.Value)
         ElseIf RB_Aufsatz.Checked = True Then
-            Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = 4
+            Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = RLKAufsatz
             Projekt.Fassade(I).Fenster(K).Rollladen.UWert_AufsatzRK = Get_Const_RK_Aufsatz_UWert(CB_Aufsatz_UWert.Text)
             Projekt.Fassade(I).Fenster(K).Rollladen.Hohe_AufsatzRK = CSng(NUD_Hoehe_RK.Value)
         End If

@@ -87,8 +87,8 @@ Public Class UserControl_15_Austauschfenster
         ChB_RL_VonBestand.Checked = Projekt.Fassade(i).Fenster(ii).Austauschfenster.RL_VonBestand
         ' An RL_Typ other than 1 or 2 leaves both radio buttons as they were.
         Select Case Projekt.Fassade(i).Fenster(ii).Austauschfenster.RL_Typ
-            Case 1 : RB_RL_Aufsatz.Checked = True
-            Case 2 : RB_RL_entfaellt.Checked = True
+            Case RL_neuAufsatz : RB_RL_Aufsatz.Checked = True
+            Case RL_entfaellt : RB_RL_entfaellt.Checked = True
         End Select
         ' Assigning a Value outside Minimum..Maximum throws. Here the height must be 0..999 and
         ' the coefficient 0.3..5.9.
@@ -123,7 +123,7 @@ Public Class UserControl_15_Austauschfenster
 
         ' Checking RB_FenstertypVonBestand fires its handler, which overwrites F_Rahmenanteil with
         ' the existing window's geometry. The lines below then show those copied values.
-        If Projekt.Fassade(i).Fenster(ii).Austauschfenster.F_Geometrie = 2 Then
+        If Projekt.Fassade(i).Fenster(ii).Austauschfenster.F_Geometrie = F_neuerFenstertyp Then
             RB_neuerFenstertyp.Checked = True
         Else
             RB_FenstertypVonBestand.Checked = True
@@ -319,9 +319,9 @@ Public Class UserControl_15_Austauschfenster
         ' If neither radio button is checked, F_Geometrie keeps its previous value. The same
         ' applies to RL_Typ below.
         If RB_neuerFenstertyp.Checked Then
-            Projekt.Fassade([iF]).Fenster(iW).Austauschfenster.F_Geometrie = 2
+            Projekt.Fassade([iF]).Fenster(iW).Austauschfenster.F_Geometrie = F_neuerFenstertyp
         ElseIf RB_FenstertypVonBestand.Checked Then
-            Projekt.Fassade([iF]).Fenster(iW).Austauschfenster.F_Geometrie = 1
+            Projekt.Fassade([iF]).Fenster(iW).Austauschfenster.F_Geometrie = F_VonBestand
         End If
 
         With Projekt.Fassade([iF]).Fenster(iW)
@@ -349,9 +349,9 @@ Public Class UserControl_15_Austauschfenster
 
             .Austauschfenster.RL_VonBestand = ChB_RL_VonBestand.Checked
             If RB_RL_Aufsatz.Checked Then
-                .Austauschfenster.RL_Typ = 1
+                .Austauschfenster.RL_Typ = RL_neuAufsatz
             ElseIf RB_RL_entfaellt.Checked Then
-                .Austauschfenster.RL_Typ = 2
+                .Austauschfenster.RL_Typ = RL_entfaellt
             End If
             .Austauschfenster.RL_Hoehe = NUD_RL_Hoehe.Value
             .Austauschfenster.RL_Durchgangskoeff = NUD_RL_Durchgangskoeff.Value
@@ -435,12 +435,12 @@ Public Class UserControl_15_Austauschfenster
     Private Sub ChB_RV_oben_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChB_RV_oben.CheckedChanged
         ' With kasten type 3 the top widening cannot be switched off, matching the message.
         ' Re-checking re-enters this handler, which only enables the field and keeps its value.
-        If Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = 3 And ChB_RV_oben.Checked = False Then
+        If Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = RLKVorbau And ChB_RV_oben.Checked = False Then
             ChB_RV_oben.Checked = True
             NUD_RV_oben.Enabled = True
             MsgBox("Die Rahmenverbreiterung oben muss mindestens die Höhe des Vorbau-Rollladenkastens enthalten!", MsgBoxStyle.OkOnly, "Eingabefehler")
         Else
-            If Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = 3 Then
+            If Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen.Rollladenkasten = RLKVorbau Then
                 NUD_RV_oben.Enabled = True
             ElseIf ChB_RV_oben.Checked Then
                 NUD_RV_oben.Enabled = True
