@@ -221,13 +221,13 @@ Partial Public Class Dialog_Standardeinstellungen
         ' Only the sub-type box matching the material code is filled: 1 CB_Holz, 4 CB_HolzAlu, 3
         ' CB_Kunststoff, 2 CB_AluStahl. Any other code fills none, and the three unused boxes keep
         ' their text.
-        If DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = 1 Then
+        If DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = Holz Then
             CB_Holz.Text = Get_Str_RahmenHolz(DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt)
-        ElseIf DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = 4 Then
+        ElseIf DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = HolzAlu Then
             CB_HolzAlu.Text = Get_Str_RahmenHolzAlu(DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt)
-        ElseIf DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = 3 Then
+        ElseIf DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = Kunststoff Then
             CB_Kunststoff.Text = Get_Str_RahmenKunststoff(DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt)
-        ElseIf DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = 2 Then
+        ElseIf DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = AluStahlEdel Then
             CB_AluStahl.Text = Get_Str_RahmenAluStahl(DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt)
         End If
         NUD_Blendrahmen.Value = DEFAULT_Projekt.Fenster.Rahmeninfo.Blendrahmen

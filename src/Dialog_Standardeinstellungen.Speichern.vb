@@ -103,13 +103,13 @@ Partial Public Class Dialog_Standardeinstellungen
             DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = Get_Const_Rahmenmaterial(CB_Rahmenmaterial.Text)
             'Rahmenmaterial Detail
             Select Case DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial
-                Case 1 'Holz
+                Case Holz 'Holz
                     DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt = Get_Const_RahmenHolz(CB_Holz.Text)
-                Case 4 'Holz-Alu
+                Case HolzAlu 'Holz-Alu
                     DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt = Get_Const_RahmenHolzAlu(CB_HolzAlu.Text)
-                Case 3 'Kunststoff
+                Case Kunststoff 'Kunststoff
                     DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt = Get_Const_RahmenKunststoff(CB_Kunststoff.Text)
-                Case 2 'Alu/Stahl
+                Case AluStahlEdel 'Alu/Stahl
                     DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt = Get_Const_RahmenAluStahl(CB_AluStahl.Text)
             End Select
             DEFAULT_Projekt.Fenster.Rahmeninfo.Blendrahmen = NUD_Blendrahmen.Value

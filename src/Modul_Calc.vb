@@ -278,7 +278,7 @@ Module Modul_Calc
             Dicke = (Projekt.Fassade(i).Fenster(j).Rahmeninfo.Blendrahmen + Projekt.Fassade(i).Fenster(j).Rahmeninfo.Fluegelrahmen) / 2
 
             Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.Rahmenmaterial
-                Case 1
+                Case Holz
                     ' Holz
                     If Dicke < 30 Or Dicke > 170 Then txtFehler &= vbNewLine & "Die gemittelte Breite von Blend- und Flügelrahmen sollte nach DIN EN ISO 10077 zwischen 30 mm und 170 mm liegen."
                     Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.RahmenmaterialArt
@@ -291,7 +291,7 @@ Module Modul_Calc
                     End Select
 
 
-                Case 3 ' Kunststoff
+                Case Kunststoff ' Kunststoff
                     Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.RahmenmaterialArt
                         Case 2 ' Zwei-Kammer
                             ' Year codes here and elsewhere follow Baujahr_Check and the warning
@@ -320,7 +320,7 @@ Module Modul_Calc
                     End Select
 
 
-                Case 2
+                Case AluStahlEdel
                     ' Alu
                     Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.RahmenmaterialArt
                         Case 2 ' Blende und Flügel gedämmt
@@ -341,7 +341,7 @@ Module Modul_Calc
 
                     End Select
 
-                Case 4
+                Case HolzAlu
                     'Holz-Alu
                     Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.RahmenmaterialArt
                         Case 1
@@ -381,7 +381,7 @@ Module Modul_Calc
         j = iFenster
 
         Select Case Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Verglasungsaufbau
-            Case 1
+            Case einfach
                 ' Einfache unbeschichtete Verglasung
                 If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 1) Or _
                    (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 1) Then
@@ -393,9 +393,9 @@ Module Modul_Calc
 
             ' Beschichtung 1 counts as uncoated. Coated double glazing stores 1.4 for codes 1 to
             ' 3, with a warning for 1 and 2. Code 4 stores 1.2 and code 5 stores 1.1.
-            Case 2
+            Case zweifach
                 ' Zweifache Verglasung
-                If Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Beschichtung = 1 Then
+                If Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Beschichtung = ohne Then
                     ' For uncoated double glazing the year code only decides the warning. Both
                     ' branches store the same values by spacing code: 1 gives 3.4, 2 or 3 give
                     ' 3.2, and any other gives 2.8.
@@ -454,9 +454,9 @@ Module Modul_Calc
             ' Triple glazing with Beschichtung 1 or 4 uses the uncoated values, and only year code
             ' 2 avoids the warning. Spacing codes 1 to 3 give 2.2; larger spacing gives 2.1. Other
             ' coatings give 0.7, without a warning only for year codes 4 and 5.
-            Case 3
+            Case dreifach
                 'Dreifache Verglasung
-                If Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Beschichtung = 1 Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Beschichtung = 4 Then
+                If Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Beschichtung = ohne Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Beschichtung = Sonnenschutz Then
                     Select Case Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Scheibenzwischenraeume
                         Case 1, 2, 3
                             ' 6 bis 10 mm Scheibenzwischenraum
@@ -492,12 +492,12 @@ Module Modul_Calc
                 End If
 
             ' Compound glazing stores 2.8 for every year code, without a warning.
-            Case 4
+            Case V2mal1
                 ' Verbundverglasung
                 Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 2.8
 
             ' 2+1 glazing stores 2.0 for every year code; codes 4 and 5 only add a warning.
-            Case 5
+            Case V2plus1
                 ' 2 + 1
                 If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 4 Or Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 5)) Or _
                    (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 4 Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 5)) Then
@@ -537,29 +537,29 @@ Module Modul_Calc
             Return 0
         ElseIf Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet < 2 Then
             Select Case Projekt.Fassade(i).Fenster(j).Fensterinfo.Neigung
-                Case 1
+                Case G90senkrecht
                     Return 0
-                Case 2
+                Case G60
                     Return 0.37
-                Case 3
+                Case G45
                     Return 0.48
-                Case 4
+                Case G30
                     Return 0.54
-                Case 5
+                Case G0horizontal
                     Return 0.56
             End Select
         ElseIf Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet <= 4 Then
 
             Select Case Projekt.Fassade(i).Fenster(j).Fensterinfo.Neigung
-                Case 1
+                Case G90senkrecht
                     Get_Neigung_Aufschlag = 0
-                Case 2
+                Case G60
                     Get_Neigung_Aufschlag = 0.17
-                Case 3
+                Case G45
                     Get_Neigung_Aufschlag = 0.21
-                Case 4
+                Case G30
                     Get_Neigung_Aufschlag = 0.25
-                Case 5
+                Case G0horizontal
                     Get_Neigung_Aufschlag = 0.27
             End Select
         End If
@@ -582,7 +582,7 @@ Module Modul_Calc
         Else
 
             Select Case Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Verglasungsaufbau
-                Case 1, 4
+                Case einfach, V2mal1
                     ' Einfachverglasung
                     Get_Psi_Abstandhalter = 0
                     Exit Function
@@ -592,10 +592,10 @@ Module Modul_Calc
                 Case 1, 2
                     ' Abstandhalter Alu, Edelstahl oder Kunststoff
                     Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.Rahmenmaterial
-                        Case 1, 3, 4
+                        Case Holz, Kunststoff, HolzAlu
                             ' Holz, Kunststoff, Holz/Alu
                             Get_Psi_Abstandhalter = Get_H_K_RVAluEdel_RVKunststoff(Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr, Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.RandverbundAbstand)
-                        Case 2
+                        Case AluStahlEdel
                             ' Metall
                             If Projekt.Fassade(i).Fenster(j).Rahmeninfo.RahmenmaterialArt = 2 Then
                                 Get_Psi_Abstandhalter = Get_Metm_RVAluEdel_RVKunststoff(Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr, Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.RandverbundAbstand)
@@ -1399,7 +1399,7 @@ Module Modul_Calc
         'Verbundverglasung Tabelle 11
         '2 + 1 Verglasung Tabelle 12
 
-        If Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Beschichtung = 4 Then
+        If Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Beschichtung = Sonnenschutz Then
             ' Sonnenschutzverglasung
             Select Case intJahr
                 Case 1, 2
@@ -1413,7 +1413,7 @@ Module Modul_Calc
 
             Select Case Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Verglasungsaufbau
 
-                Case 1
+                Case einfach
                     ' Einfachverglasung
                     If (Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.gleichFenster And Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 1) Or _
                        (Not Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.gleichFenster And Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Baujahr = 1) Then
@@ -1422,9 +1422,9 @@ Module Modul_Calc
                         txtFehler &= vbNewLine & "Einfacher Verglasungsaufbau nach 1978 unwahrscheinlich."
                         Return 0.8
                     End If
-                Case 2
+                Case zweifach
                     ' Zweifachverglasung
-                    If Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Beschichtung = 1 Then
+                    If Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Beschichtung = ohne Then
 
                         ' Uncoated double glazing is 0.75 for every year. A warning is added only
                         ' for year codes other than 2 to 5 combined with a spacing code other than
@@ -1457,9 +1457,9 @@ Module Modul_Calc
                         End If
                     End If
 
-                Case 3
+                Case dreifach
                     ' Dreifachverglasung
-                    If Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Beschichtung = 1 Then
+                    If Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Beschichtung = ohne Then
                         If intJahr = 2 Then
                             Return 0.65
                         Else
@@ -1478,10 +1478,10 @@ Module Modul_Calc
                         End If
 
                     End If
-                Case 4
+                Case V2mal1
                     ' Verbundverglasung
                     Return 0.75
-                Case 5
+                Case V2plus1
                     ' 2 + 1  Scheiben 
                     If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 4 Or Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 5 Then
                         txtFehler &= vbNewLine & "2 + 1 Verglasungsaufbau nach 1998 unwahrscheinlich."
@@ -1947,11 +1947,11 @@ Module Modul_Calc
                     If Not bReferenz Then
                         ' Im Bestand
                         Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.Funktionsfugen
-                            Case 1
+                            Case Falzdichtungen_mehrAls1
                                 Lueftung_S = Fl_Element * 0.1 * 0.34 * 2.5 / G
-                            Case 2
+                            Case Falzdichtungen_genau1
                                 Lueftung_S = Fl_Element * 0.2 * 0.34 * 2.5 / G
-                            Case 3, 4
+                            Case Falzdichtung_ohneOderBeschaedigt, Falzdichtungen_verzogenerFluegelrahmen
                                 Lueftung_S = Fl_Element * 0.5 * 0.34 * 2.5 / G
                         End Select
                     End If
@@ -2054,7 +2054,7 @@ Module Modul_Calc
         Himmelsrichtung = Get_Sektor_NOSW(Projekt.Fassade(i).Fenster(j).Fensterinfo.Himmelsrichtung)
 
         Select Case Projekt.Fassade(i).Fenster(j).Fensterinfo.Neigung
-            Case 1, 2, 3
+            Case G90senkrecht, G60, G45
                 Select Case Himmelsrichtung
                     Case 5 ' Süden
                         If Solarstrahlung_Kh_a = 1 Then

@@ -54,7 +54,7 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Fensterinfo.Baujahr = 2
         DEFAULT_Projekt.Fenster.Fensterinfo.BaujahrAbweichend = False
         DEFAULT_Projekt.Fenster.Fensterinfo.Himmelsrichtung = Get_HimmelsrichtungsWinkel("West")
-        DEFAULT_Projekt.Fenster.Fensterinfo.Neigung = 1
+        DEFAULT_Projekt.Fenster.Fensterinfo.Neigung = G90senkrecht
         DEFAULT_Projekt.Fenster.Fensterinfo.Brandschutz = 1
         DEFAULT_Projekt.Fenster.Fensterinfo.Sicherheit = 1
         DEFAULT_Projekt.Fenster.Fensterinfo.Schallschutzfenster = False
@@ -66,11 +66,11 @@ Module Modul_DEFAULT
 
         DEFAULT_Projekt.Fenster.Rahmeninfo.Blendrahmen = 68
         DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenluefter = 1
-        DEFAULT_Projekt.Fenster.Rahmeninfo.Funktionsfugen = 1
+        DEFAULT_Projekt.Fenster.Rahmeninfo.Funktionsfugen = Falzdichtungen_mehrAls1
         DEFAULT_Projekt.Fenster.Rahmeninfo.Fluegelrahmen = 68
-        DEFAULT_Projekt.Fenster.Rahmeninfo.Funktionsfugen = 3
+        DEFAULT_Projekt.Fenster.Rahmeninfo.Funktionsfugen = Falzdichtung_ohneOderBeschaedigt
         DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenart = 1
-        DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = 1
+        DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = Holz
         DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt = 2
 
         DEFAULT_Projekt.Fenster.Rahmenanteil.Fenstertyp = 1
@@ -97,8 +97,8 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Scheibenzwischenraeume = 4
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Sprossen.SprossenArt = 0
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Sprossen.SprossenKreuz = 1
-        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Verglasungsaufbau = 2
-        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Beschichtung = 1
+        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Verglasungsaufbau = zweifach
+        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Beschichtung = ohne
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Messwert = False
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.UgWert_Berechnet = 0
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.UgWert_Messwert = 0
@@ -106,7 +106,7 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Zustand_Gasfuellung = False
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Zustand_Schaeden = False
 
-        DEFAULT_Projekt.Fenster.Einbauinfo.Einbausituation = 1
+        DEFAULT_Projekt.Fenster.Einbauinfo.Einbausituation = anschlagStumpf
         DEFAULT_Projekt.Fenster.Einbauinfo.erschwerterAusbau = False
         DEFAULT_Projekt.Fenster.Einbauinfo.FugeAussen = True
         DEFAULT_Projekt.Fenster.Einbauinfo.FugeInnen = True
@@ -114,8 +114,8 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Rollladen.UWert_AufsatzRK = 2
         DEFAULT_Projekt.Fenster.Rollladen.Hohe_AufsatzRK = 200
         DEFAULT_Projekt.Fenster.Rollladen.Rollladenkasten = RLKEinbau
-        DEFAULT_Projekt.Fenster.Rollladen.Vorbau_Behang = 1
-        DEFAULT_Projekt.Fenster.Rollladen.Bedienung = 1
+        DEFAULT_Projekt.Fenster.Rollladen.Vorbau_Behang = Vorbau_Behanginnen
+        DEFAULT_Projekt.Fenster.Rollladen.Bedienung = Gurt
 
         DEFAULT_Projekt.Fenster.Austauschfenster.F_Geometrie = F_VonBestand
         DEFAULT_Projekt.Fenster.Austauschfenster.F_Rahmenanteil.a = 100

@@ -676,22 +676,22 @@ Module Modul_Print
         Print_Zeilenumbruch(10)
 
         ' Only materials 1 to 4 add a detail row.
-        If (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = 1) Then
+        If (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = Holz) Then
             'Holz
             Print_Tab(113)
             Print_Text(Get_Str_RahmenHolz(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt), gr, False, 10, "Times New Roman")
             Print_Zeilenumbruch(10)
-        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = 4) Then
+        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = HolzAlu) Then
             'Holz-Alu
             Print_Tab(113)
             Print_Text(Get_Str_RahmenHolzAlu(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt), gr, False, 10, "Times New Roman")
             Print_Zeilenumbruch(10)
-        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = 3) Then
+        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = Kunststoff) Then
             'Kunststoff
             Print_Tab(113)
             Print_Text(Get_Str_RahmenKunststoff(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt), gr, False, 10, "Times New Roman")
             Print_Zeilenumbruch(10)
-        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = 2) Then
+        ElseIf (Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.Rahmenmaterial = AluStahlEdel) Then
             'Alu-Stahl
             Print_Tab(113)
             Print_Text(Get_Str_RahmenAluStahl(Projekt.Fassade(iFas).Fenster(iFen).Rahmeninfo.RahmenmaterialArt), gr, False, 10, "Times New Roman")

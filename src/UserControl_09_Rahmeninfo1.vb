@@ -41,10 +41,10 @@ Public Class UserControl_09_Rahmeninfo1
             ' The material goes first: its SelectedIndexChanged shows the matching sub-list.
             CB_Rahmenmaterial.Text = Get_Str_Rahmenmaterial(.Rahmenmaterial)
             Select Case .Rahmenmaterial
-                Case 1 : CB_Holz.Text = Get_Str_RahmenHolz(.RahmenmaterialArt)
-                Case 2 : CB_AluStahl.Text = Get_Str_RahmenAluStahl(.RahmenmaterialArt)
-                Case 3 : CB_Kunststoff.Text = Get_Str_RahmenKunststoff(.RahmenmaterialArt)
-                Case 4 : CB_HolzAlu.Text = Get_Str_RahmenHolzAlu(.RahmenmaterialArt)
+                Case Holz : CB_Holz.Text = Get_Str_RahmenHolz(.RahmenmaterialArt)
+                Case AluStahlEdel : CB_AluStahl.Text = Get_Str_RahmenAluStahl(.RahmenmaterialArt)
+                Case Kunststoff : CB_Kunststoff.Text = Get_Str_RahmenKunststoff(.RahmenmaterialArt)
+                Case HolzAlu : CB_HolzAlu.Text = Get_Str_RahmenHolzAlu(.RahmenmaterialArt)
             End Select
             NUD_Blendrahmen.Value = .Blendrahmen
             NUD_Fluegelrahmen.Value = .Fluegelrahmen
@@ -59,10 +59,10 @@ Public Class UserControl_09_Rahmeninfo1
             .Rahmenart = Get_Const_Rahmenart(CB_Rahmenart.Text)
             .Rahmenmaterial = Get_Const_Rahmenmaterial(CB_Rahmenmaterial.Text)
             Select Case .Rahmenmaterial
-                Case 1 : .RahmenmaterialArt = Get_Const_RahmenHolz(CB_Holz.Text)
-                Case 2 : .RahmenmaterialArt = Get_Const_RahmenAluStahl(CB_AluStahl.Text)
-                Case 3 : .RahmenmaterialArt = Get_Const_RahmenKunststoff(CB_Kunststoff.Text)
-                Case 4 : .RahmenmaterialArt = Get_Const_RahmenHolzAlu(CB_HolzAlu.Text)
+                Case Holz : .RahmenmaterialArt = Get_Const_RahmenHolz(CB_Holz.Text)
+                Case AluStahlEdel : .RahmenmaterialArt = Get_Const_RahmenAluStahl(CB_AluStahl.Text)
+                Case Kunststoff : .RahmenmaterialArt = Get_Const_RahmenKunststoff(CB_Kunststoff.Text)
+                Case HolzAlu : .RahmenmaterialArt = Get_Const_RahmenHolzAlu(CB_HolzAlu.Text)
             End Select
             .Blendrahmen = NUD_Blendrahmen.Value
             .Fluegelrahmen = NUD_Fluegelrahmen.Value

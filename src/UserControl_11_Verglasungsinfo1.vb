@@ -81,15 +81,15 @@ Public Class UserControl_11_Verglasungsinfo1
         End If
 
         Select Case Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau
-            Case 1
+            Case einfach
                 RB_einfach.Checked = True
-            Case 2
+            Case zweifach
                 RB_zweifach.Checked = True
-            Case 3
+            Case dreifach
                 RB_dreifach.Checked = True
-            Case 4
+            Case V2mal1
                 RB_2mal1.Checked = True
-            Case 5
+            Case V2plus1
                 RB_2plus1.Checked = True
         End Select
 
@@ -126,10 +126,10 @@ Public Class UserControl_11_Verglasungsinfo1
         CB_Verglasung_Scheibenzwischenraeume.Text = Get_Str_Scheibenzwischenraeume(Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Scheibenzwischenraeume)
 
         Select Case Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung
-            Case 1 : RB_ohne.Checked = True
-            Case 2 : RB_LowE.Checked = True
-            Case 3 : RB_LowE_Sonnenschutz.Checked = True
-            Case 4 : RB_Sonnenschutz.Checked = True
+            Case ohne : RB_ohne.Checked = True
+            Case LowE : RB_LowE.Checked = True
+            Case LowE_Sonnenschutz : RB_LowE_Sonnenschutz.Checked = True
+            Case Sonnenschutz : RB_Sonnenschutz.Checked = True
         End Select
 
         If (Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Zustand_Beschlag = True) Then
@@ -193,7 +193,7 @@ Public Class UserControl_11_Verglasungsinfo1
             Label_Randverbund.Visible = False
             Panel_Zwischenraeume.Visible = False
             Label_Zwischenraeume.Visible = False
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 1
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = einfach
             If ChB_Beschlag.Checked = True Then ChB_Beschlag.Checked = False
             ChB_Beschlag.Enabled = False
         Else
@@ -211,7 +211,7 @@ Public Class UserControl_11_Verglasungsinfo1
             Label_Randverbund.Visible = True
             Panel_Zwischenraeume.Visible = True
             Label_Zwischenraeume.Visible = True
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 2
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = zweifach
         End If
 
     End Sub
@@ -224,7 +224,7 @@ Public Class UserControl_11_Verglasungsinfo1
             Label_Randverbund.Visible = True
             Panel_Zwischenraeume.Visible = True
             Label_Zwischenraeume.Visible = True
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 3
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = dreifach
         End If
     End Sub
     Private Sub RB_2mal1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RB_2mal1.CheckedChanged
@@ -237,7 +237,7 @@ Public Class UserControl_11_Verglasungsinfo1
             Label_Randverbund.Visible = False
             Panel_Zwischenraeume.Visible = False
             Label_Zwischenraeume.Visible = False
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 4
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = V2mal1
         End If
 
     End Sub
@@ -250,7 +250,7 @@ Public Class UserControl_11_Verglasungsinfo1
             Label_Randverbund.Visible = True
             Panel_Zwischenraeume.Visible = True
             Label_Zwischenraeume.Visible = True
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 5
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = V2plus1
         End If
 
     End Sub
@@ -264,15 +264,15 @@ Public Class UserControl_11_Verglasungsinfo1
         Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.gleichFenster = ChB_gleichFenster.Checked
 
         If (RB_einfach.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 1
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = einfach
         ElseIf (RB_zweifach.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 2
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = zweifach
         ElseIf (RB_dreifach.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 3
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = dreifach
         ElseIf (RB_2mal1.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 4
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = V2mal1
         ElseIf (RB_2plus1.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = 5
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Verglasungsaufbau = V2plus1
         End If
 
         ' When bars are off, only SprossenArt is reset; SprossenKreuz keeps its last value.
@@ -307,13 +307,13 @@ Public Class UserControl_11_Verglasungsinfo1
         ' Codes are 3 for Low-E plus sun protection and 4 for sun protection alone, the same
         ' mapping Update_Anzeige reads back.
         If (RB_ohne.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung = 1
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung = ohne
         ElseIf (RB_LowE.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung = 2
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung = LowE
         ElseIf (RB_Sonnenschutz.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung = 4
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung = Sonnenschutz
         ElseIf (RB_LowE_Sonnenschutz.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung = 3
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Beschichtung = LowE_Sonnenschutz
         End If
 
         If (ChB_Beschlag.Checked = True) Then

@@ -66,11 +66,11 @@ Public Class UserControl_13_Einbauinfo1
 
         ' A value other than 1 to 3 leaves all three buttons as they were.
         Select Case Projekt.Fassade([iF]).Fenster(iFe).Einbauinfo.Einbausituation
-            Case 1
+            Case anschlagStumpf
                 RB_Anschlag_Stumpf.Checked = True
-            Case 2
+            Case anschlagInnen
                 RB_Anschlag_Innen.Checked = True
-            Case 3
+            Case anschlagAussen
                 RB_Anschlag_Aussen.Checked = True
         End Select
 
@@ -105,11 +105,11 @@ Public Class UserControl_13_Einbauinfo1
         End If
         ' If none of the three is checked, Einbausituation keeps its stored value.
         If RB_Anschlag_Stumpf.Checked = True Then
-            Projekt.Fassade([iF]).Fenster(iFe).Einbauinfo.Einbausituation = 1
+            Projekt.Fassade([iF]).Fenster(iFe).Einbauinfo.Einbausituation = anschlagStumpf
         ElseIf RB_Anschlag_Innen.Checked = True Then
-            Projekt.Fassade([iF]).Fenster(iFe).Einbauinfo.Einbausituation = 2
+            Projekt.Fassade([iF]).Fenster(iFe).Einbauinfo.Einbausituation = anschlagInnen
         ElseIf RB_Anschlag_Aussen.Checked = True Then
-            Projekt.Fassade([iF]).Fenster(iFe).Einbauinfo.Einbausituation = 3
+            Projekt.Fassade([iF]).Fenster(iFe).Einbauinfo.Einbausituation = anschlagAussen
         End If
 
         If ChB_Ausbau_erschwert.Checked = True Then

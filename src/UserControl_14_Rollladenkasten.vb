@@ -88,9 +88,9 @@ Public Class UserControl_14_Rollladenkasten
                 RB_Aufsatz.Checked = True
         End Select
 
-        If Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = 1 Then
+        If Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = Vorbau_Behanginnen Then
             RB_Vorbau_BehangInnen.Checked = True
-        ElseIf Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = 2 Then
+        ElseIf Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = Vorbau_BehangAussen Then
             RB_Vorbau_BehangAussen.Checked = True
         End If
 
@@ -105,11 +105,11 @@ Public Class UserControl_14_Rollladenkasten
 
 
         Select Case Projekt.Fassade(I).Fenster(K).Rollladen.Bedienung
-            Case 1
+            Case Gurt
                 RB_Gurt.Checked = True
-            Case 2
+            Case Kurbel
                 RB_Kurbel.Checked = True
-            Case 3
+            Case Motor
                 RB_Motor.Checked = True
         End Select
 
@@ -137,9 +137,9 @@ Public Class UserControl_14_Rollladenkasten
         ElseIf RB_Vorbau.Checked = True Then
             Projekt.Fassade(I).Fenster(K).Rollladen.Rollladenkasten = RLKVorbau
             If RB_Vorbau_BehangAussen.Checked = True Then
-                Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = 2
+                Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = Vorbau_BehangAussen
             Else
-                Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = 1
+                Projekt.Fassade(I).Fenster(K).Rollladen.Vorbau_Behang = Vorbau_Behanginnen
             End If
             Projekt.Fassade(I).Fenster(K).Rollladen.Hohe_AufsatzRK = CSng(NUD_Hoehe_RK.Value)
         ElseIf RB_Aufsatz.Checked = True Then
@@ -150,11 +150,11 @@ Public Class UserControl_14_Rollladenkasten
 
 
         If RB_Gurt.Checked = True Then
-            Projekt.Fassade(I).Fenster(K).Rollladen.Bedienung = 1
+            Projekt.Fassade(I).Fenster(K).Rollladen.Bedienung = Gurt
         ElseIf RB_Kurbel.Checked = True Then
-            Projekt.Fassade(I).Fenster(K).Rollladen.Bedienung = 2
+            Projekt.Fassade(I).Fenster(K).Rollladen.Bedienung = Kurbel
         ElseIf RB_Motor.Checked = True Then
-            Projekt.Fassade(I).Fenster(K).Rollladen.Bedienung = 3
+            Projekt.Fassade(I).Fenster(K).Rollladen.Bedienung = Motor
         End If
 
 
