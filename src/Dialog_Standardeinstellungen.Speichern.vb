@@ -55,13 +55,13 @@ Partial Public Class Dialog_Standardeinstellungen
             DEFAULT_Projekt.Fassade.Windexposition = Get_Const_Windexposition(CB_Windexposition.Text)
             'Aussenlaermsituationlaerm
             If RB_keinAussenlaerm.Checked = True Then
-                DEFAULT_Projekt.Fassade.Aussenlaermsituation = 4
+                DEFAULT_Projekt.Fassade.Aussenlaermsituation = enuAussenlaermsituation.kein
             ElseIf RB_Schalldaemmung.Checked = True Then
-                DEFAULT_Projekt.Fassade.Aussenlaermsituation = 1
+                DEFAULT_Projekt.Fassade.Aussenlaermsituation = enuAussenlaermsituation.Schalldaemmung_erechnet
             ElseIf RB_Beurteilungspegel.Checked = True Then
-                DEFAULT_Projekt.Fassade.Aussenlaermsituation = 2
+                DEFAULT_Projekt.Fassade.Aussenlaermsituation = enuAussenlaermsituation.Beurteilungspegel_berechnet
             ElseIf RB_Abschaetzung.Checked = True Then
-                DEFAULT_Projekt.Fassade.Aussenlaermsituation = 3
+                DEFAULT_Projekt.Fassade.Aussenlaermsituation = enuAussenlaermsituation.Grobabschaetzung_Laerm_aus_StrausSchienenverkehr
             End If
             ' Both levels are saved whatever noise situation is chosen, so a disabled field still
             ' keeps its value.

@@ -1507,18 +1507,17 @@ Module Modul_Calc
 
         Himmelsrichtung = Get_Sektor_NOSW(Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Himmelsrichtung)
         Select Case Himmelsrichtung
-            Case 5
-                ' Süden
+            Case Sued
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Oben Then Get_F *= 0.55
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Links Then Get_F *= 0.75
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Rechts Then Get_F *= 0.75
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Vorne Then Get_F *= 0.4
-            Case 3, 7
+            Case Ost, West
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Oben Then Get_F *= 0.6
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Links Then Get_F *= 0.75
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Rechts Then Get_F *= 0.75
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Vorne Then Get_F *= 0.55
-            Case 1
+            Case Nord
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Oben Then Get_F *= 0.65
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Links Then Get_F *= 1
                 If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Verschattung_Rechts Then Get_F *= 1
@@ -2056,7 +2055,7 @@ Module Modul_Calc
         Select Case Projekt.Fassade(i).Fenster(j).Fensterinfo.Neigung
             Case G90senkrecht, G60, G45
                 Select Case Himmelsrichtung
-                    Case 5 ' Süden
+                    Case Sued
                         If Solarstrahlung_Kh_a = 1 Then
                             Strahlung = 584
                         ElseIf Solarstrahlung_Kh_a = 2 Then
@@ -2065,7 +2064,7 @@ Module Modul_Calc
                             Strahlung = 270
                         End If
 
-                    Case 1  ' Norden
+                    Case Nord
                         If Solarstrahlung_Kh_a = 1 Then
                             Strahlung = 400
                         ElseIf Solarstrahlung_Kh_a = 2 Then
@@ -2101,20 +2100,21 @@ Module Modul_Calc
     End Function
 
     ''' <summary>
-    ''' Splits an angle in degrees into 90° sectors centred on 0, 90, 180 and 270, giving 1, 3, 5
-    ''' and 7. A negative angle maps like that angle plus 360, so −90 and 270 both give 7.
-    ''' Boundaries belong to the higher sector, so 45 gives 3 and 135 gives 5.
+    ''' Splits an angle in degrees into 90° sectors centred on 0, 90, 180 and 270, giving the
+    ''' orientation codes Nord, Ost, Sued and West. A negative angle maps like that angle plus 360,
+    ''' so −90 and 270 both give West. Boundaries belong to the higher sector, so 45 gives Ost and
+    ''' 135 gives Sued.
     ''' </summary>
     Function Get_Sektor_NOSW(ByVal rotation As Single) As Byte
 
         If (rotation >= -45 And rotation < 45) Or rotation >= 315 Or (rotation >= -360 And rotation < -315) Then
-            Return 1
+            Return Nord
         ElseIf (rotation >= -135 And rotation < -45) Or (rotation >= 225 And rotation < 315) Then
-            Return 7
+            Return West
         ElseIf (rotation >= -315 And rotation < -225) Or (rotation >= 45 And rotation < 135) Then
-            Return 3
+            Return Ost
         ElseIf (rotation >= -225 And rotation < -135) Or (rotation >= 135 And rotation < 225) Then
-            Return 5
+            Return Sued
         Else
             Return ""
         End If

@@ -40,7 +40,7 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fassade.Bezeichnung = "West Fassade"
         DEFAULT_Projekt.Fassade.Windexposition = 2
         DEFAULT_Projekt.Fassade.Strahlungsaustausch = 2
-        DEFAULT_Projekt.Fassade.Aussenlaermsituation = 4
+        DEFAULT_Projekt.Fassade.Aussenlaermsituation = enuAussenlaermsituation.kein
         DEFAULT_Projekt.Fassade.Beurteilungspegel = 45
         DEFAULT_Projekt.Fassade.Schalldaemmung = 20
         DEFAULT_Projekt.Fassade.Schienenverkehr = False

@@ -415,17 +415,17 @@ Module Modul_Print
 
             Print_Ueberschrift(gr, 4, "Außenlärmsituation:", False)
             ' Any value other than 4, 1 or 2 falls through to the traffic branch.
-            If (Projekt.Fassade(iFas).Aussenlaermsituation = 4) Then
+            If (Projekt.Fassade(iFas).Aussenlaermsituation = enuAussenlaermsituation.kein) Then
                 'kein Lärm
                 Print_Tab(55)
                 Print_Text("kein Außenlärm", gr, False, 10, "Times New Roman")
-            ElseIf (Projekt.Fassade(iFas).Aussenlaermsituation = 1) Then
+            ElseIf (Projekt.Fassade(iFas).Aussenlaermsituation = enuAussenlaermsituation.Schalldaemmung_erechnet) Then
                 'Rw = ..
                 Print_Tab(55)
                 Print_Text("Anforderungen an die Schalldämmung: ", gr, False, 10, "Times New Roman")
                 Print_Tab(113)
                 Print_Text(Projekt.Fassade(iFas).Schalldaemmung & " dB", gr, False, 10, "Times New Roman")
-            ElseIf (Projekt.Fassade(iFas).Aussenlaermsituation = 2) Then
+            ElseIf (Projekt.Fassade(iFas).Aussenlaermsituation = enuAussenlaermsituation.Beurteilungspegel_berechnet) Then
                 'dB(A)
                 Print_Tab(55)
                 Print_Text("Beurteilungspegel aus Lärmkarte:", gr, False, 10, "Times New Roman")
