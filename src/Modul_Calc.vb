@@ -39,19 +39,19 @@ Module Modul_Calc
             For j = 0 To Projekt.Fassade(i).Fenster.Length - 1
                 intJahr = Projekt.GebaeudeInfo.Baujahr
                 Select Case Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr
-                    Case 1
+                    Case vor1978
                         If intJahr >= 1978 Then txtMsg &= Projekt.Fassade(i).Fenster(j).Fensterinfo.lfdNr & ": Das Fenster ist älter als das Gebäude!" & vbNewLine
 
-                    Case 2
+                    Case j1978bis1989
                         If intJahr >= 1989 Then txtMsg &= Projekt.Fassade(i).Fenster(j).Fensterinfo.lfdNr & ": Das Fenster ist älter als das Gebäude!" & vbNewLine
 
-                    Case 3
+                    Case j1989bis1998
                         If intJahr >= 1998 Then txtMsg &= Projekt.Fassade(i).Fenster(j).Fensterinfo.lfdNr & ": Das Fenster ist älter als das Gebäude!" & vbNewLine
 
-                    Case 4
+                    Case j1998bis2005
                         If intJahr >= 2005 Then txtMsg &= Projekt.Fassade(i).Fenster(j).Fensterinfo.lfdNr & ": Das Fenster ist älter als das Gebäude!" & vbNewLine
 
-                    Case 5
+                    Case nach2005
 
                 End Select
 
@@ -298,7 +298,7 @@ Module Modul_Calc
                             ' texts: 1 is before 1978, 2 from 1978, 3 from 1989, 4 from 1998 and 5
                             ' from 2005.
                             Select Case Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr
-                                Case 1, 2, 3
+                                Case vor1978, j1978bis1989, j1989bis1998
                                     Get_Uf = 2.2
                                 Case Else
                                     txtFehler &= vbNewLine & "PVC-Hohlprofil (2 Hohlkammern) nach 1998 unwahrscheinlich."
@@ -307,9 +307,9 @@ Module Modul_Calc
 
                         Case 3 ' Mehrkammer
                             Select Case Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr
-                                Case 1, 2
+                                Case vor1978, j1978bis1989
                                     Get_Uf = 2
-                                Case 3
+                                Case j1989bis1998
                                     Get_Uf = 1.8
                                 Case Else
                                     Get_Uf = 1.4
@@ -325,13 +325,13 @@ Module Modul_Calc
                     Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.RahmenmaterialArt
                         Case 2 ' Blende und Flügel gedämmt
                             Select Case Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr
-                                Case 1, 2
+                                Case vor1978, j1978bis1989
                                     Get_Uf = 3.8
-                                Case 3
+                                Case j1989bis1998
                                     Get_Uf = 3
-                                Case 4
+                                Case j1998bis2005
                                     Get_Uf = 2.2
-                                Case 5
+                                Case nach2005
                                     Get_Uf = 1.9
 
                             End Select
@@ -383,8 +383,8 @@ Module Modul_Calc
         Select Case Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Verglasungsaufbau
             Case einfach
                 ' Einfache unbeschichtete Verglasung
-                If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 1) Or _
-                   (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 1) Then
+                If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = vor1978) Or _
+                   (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = vor1978) Then
                     Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 5.8
                 Else
                     txtFehler &= vbNewLine & "Einfacher Verglasungsaufbau nach 1978 unwahrscheinlich."
@@ -399,8 +399,8 @@ Module Modul_Calc
                     ' For uncoated double glazing the year code only decides the warning. Both
                     ' branches store the same values by spacing code: 1 gives 3.4, 2 or 3 give
                     ' 3.2, and any other gives 2.8.
-                    If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 1) Or _
-                       (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 1) Then
+                    If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = vor1978) Or _
+                       (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = vor1978) Then
                         ' zweifach unbeschichtetes Isolierglas, Baujahr vor 1978
                         Select Case Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Scheibenzwischenraeume
                             Case 1
@@ -432,20 +432,20 @@ Module Modul_Calc
                 Else
                     '  Zwei-Scheiben WD-Glas
 
-                    If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 1 Or Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 2)) Or _
-                       (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 1 Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 2)) Then
+                    If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = vor1978 Or Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = j1978bis1989)) Or _
+                       (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = vor1978 Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = j1978bis1989)) Then
 
                         txtFehler &= vbNewLine & "Zwei-Scheiben WD-Glas vor 1989 unwahrscheinlich."
 
                         Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 1.4
-                    ElseIf (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 3) Or _
-                           (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 3) Then
+                    ElseIf (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = j1989bis1998) Or _
+                           (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = j1989bis1998) Then
                         Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 1.4
-                    ElseIf (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 4) Or _
-                           (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 4) Then
+                    ElseIf (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = j1998bis2005) Or _
+                           (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = j1998bis2005) Then
                         Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 1.2
-                    ElseIf (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 5) Or _
-                           (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 5) Then
+                    ElseIf (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = nach2005) Or _
+                           (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = nach2005) Then
                         Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 1.1
                     End If
 
@@ -460,8 +460,8 @@ Module Modul_Calc
                     Select Case Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Scheibenzwischenraeume
                         Case 1, 2, 3
                             ' 6 bis 10 mm Scheibenzwischenraum
-                            If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 2) Or _
-                               (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 2) Then
+                            If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = j1978bis1989) Or _
+                               (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = j1978bis1989) Then
                                 Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 2.2
                             Else
                                 txtFehler &= vbNewLine & "Dreifacher Verglasungsaufbau außerhalb von 1978 bis 1989 unwahrscheinlich."
@@ -470,8 +470,8 @@ Module Modul_Calc
                             End If
                         Case Else
                             ' größer 10 mm Scheibenzwischenraum
-                            If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 2) Or _
-                               (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 2) Then
+                            If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = j1978bis1989) Or _
+                               (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = j1978bis1989) Then
                                 Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 2.1
                             Else
                                 txtFehler &= vbNewLine & "Dreifacher Verglasungsaufbau außerhalb von 1978 bis 1989 unwahrscheinlich."
@@ -482,8 +482,8 @@ Module Modul_Calc
                     End Select
                 Else
                     ' Drei-Scheiben WD-Glas
-                    If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 4 Or Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 5)) Or _
-                       (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 4 Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 5)) Then
+                    If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = j1998bis2005 Or Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = nach2005)) Or _
+                       (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = j1998bis2005 Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = nach2005)) Then
                         Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 0.7
                     Else
                         txtFehler &= vbNewLine & "Drei-Scheiben WD-Glas vor 1989 unwahrscheinlich."
@@ -499,8 +499,8 @@ Module Modul_Calc
             ' 2+1 glazing stores 2.0 for every year code; codes 4 and 5 only add a warning.
             Case V2plus1
                 ' 2 + 1
-                If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 4 Or Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = 5)) Or _
-                   (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 4 Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = 5)) Then
+                If (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = j1998bis2005 Or Projekt.Fassade(i).Fenster(j).Fensterinfo.Baujahr = nach2005)) Or _
+                   (Not Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.gleichFenster And (Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = j1998bis2005 Or Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.Baujahr = nach2005)) Then
 
                     txtFehler &= vbNewLine & "2 + 1 Verglasungsaufbau nach 1998 unwahrscheinlich."
                     Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.UgWert_Berechnet = 2.0
@@ -589,7 +589,7 @@ Module Modul_Calc
             End Select
 
             Select Case Projekt.Fassade(i).Fenster(j).Verglasungsinfo1.RandverbundAbstand
-                Case 1, 2
+                Case RV_Abstand_AluStahl, RV_Abstand_KunstEdel
                     ' Abstandhalter Alu, Edelstahl oder Kunststoff
                     Select Case Projekt.Fassade(i).Fenster(j).Rahmeninfo.Rahmenmaterial
                         Case Holz, Kunststoff, HolzAlu
@@ -622,26 +622,26 @@ Module Modul_Calc
         ' für Holz / Kunststoff
         '  Randverbund Alu / Edelstahl / Edgetech und Randverbund Kunststoff
         Select Case RV_Abstand
-            Case 1
+            Case RV_Abstand_AluStahl
                 ' Aluminium 6 mm
                 Select Case Jahr
-                    Case 1
+                    Case vor1978
                         txtFehler &= vbNewLine & "Abstandhalter vor 1978 unwahrscheinlich."
                         Return 0.08
-                    Case 2
+                    Case j1978bis1989
                         Return 0.06
-                    Case 3, 4, 5
+                    Case j1989bis1998, j1998bis2005, nach2005
                         Return 0.08
                 End Select
-            Case 2
+            Case RV_Abstand_KunstEdel
                 ' Edgetech oder vergleichbar
                 Select Case Jahr
-                    Case 1
+                    Case vor1978
                         txtFehler &= vbNewLine & "Abstandhalter vor 1978 unwahrscheinlich."
                         Return 0.06
-                    Case 2
+                    Case j1978bis1989
                         Return 0.05
-                    Case 3, 4, 5
+                    Case j1989bis1998, j1998bis2005, nach2005
                         Return 0.06
                 End Select
         End Select
@@ -655,26 +655,26 @@ Module Modul_Calc
     Function Get_Metm_RVAluEdel_RVKunststoff(ByVal Jahr As Byte, ByVal RV_Abstand As Byte) As Single
         '  Randverbund Alu / Edelstahl / Edgetech und Randverbund Kunststoff
         Select Case RV_Abstand
-            Case 1
+            Case RV_Abstand_AluStahl
                 ' Aluminium 6 mm
                 Select Case Jahr
-                    Case 1
+                    Case vor1978
                         txtFehler &= vbNewLine & "Abstandhalter vor 1978 unwahrscheinlich."
                         Return 0.11
-                    Case 2
+                    Case j1978bis1989
                         Return 0.08
-                    Case 3, 4, 5
+                    Case j1989bis1998, j1998bis2005, nach2005
                         Return 0.11
                 End Select
-            Case 2
+            Case RV_Abstand_KunstEdel
                 ' Edgetech oder vergleichbar
                 Select Case Jahr
-                    Case 1
+                    Case vor1978
                         txtFehler &= vbNewLine & "Abstandhalter vor 1978 unwahrscheinlich."
                         Return 0.08
-                    Case 2
+                    Case j1978bis1989
                         Return 0.06
-                    Case 3, 4, 5
+                    Case j1989bis1998, j1998bis2005, nach2005
                         Return 0.08
                 End Select
         End Select
@@ -688,26 +688,26 @@ Module Modul_Calc
     Function Get_Meto_RVAluEdel_RVKunststoff(ByVal Jahr As Byte, ByVal RV_Abstand As Byte) As Single
         '  Randverbund Alu / Edelstahl / Edgetech und Randverbund Kunststoff
         Select Case RV_Abstand
-            Case 1
+            Case RV_Abstand_AluStahl
                 ' Aluminium 6 mm
                 Select Case Jahr
-                    Case 1
+                    Case vor1978
                         txtFehler &= vbNewLine & "Abstandhalter vor 1978 unwahrscheinlich."
                         Return 0.05
-                    Case 2
+                    Case j1978bis1989
                         Return 0.02
-                    Case 3, 4, 5
+                    Case j1989bis1998, j1998bis2005, nach2005
                         Return 0.05
                 End Select
-            Case 2
+            Case RV_Abstand_KunstEdel
                 ' Edgetech oder vergleichbar
                 Select Case Jahr
-                    Case 1
+                    Case vor1978
                         txtFehler &= vbNewLine & "Abstandhalter vor 1978 unwahrscheinlich."
                         Return 0.04
-                    Case 2
+                    Case j1978bis1989
                         Return 0.01
-                    Case 3, 4, 5
+                    Case j1989bis1998, j1998bis2005, nach2005
                         Return 0.04
                 End Select
         End Select
@@ -1402,7 +1402,7 @@ Module Modul_Calc
         If Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Beschichtung = Sonnenschutz Then
             ' Sonnenschutzverglasung
             Select Case intJahr
-                Case 1, 2
+                Case vor1978, j1978bis1989
                     txtFehler &= vbNewLine & "Scheibe mit Sonnenschutzverglasung vor 1989 unwahrscheinlich."
                     Return 0.35
                 Case Else
@@ -1415,8 +1415,8 @@ Module Modul_Calc
 
                 Case einfach
                     ' Einfachverglasung
-                    If (Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.gleichFenster And Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 1) Or _
-                       (Not Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.gleichFenster And Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Baujahr = 1) Then
+                    If (Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.gleichFenster And Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = vor1978) Or _
+                       (Not Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.gleichFenster And Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Baujahr = vor1978) Then
                         Return 0.8
                     Else
                         txtFehler &= vbNewLine & "Einfacher Verglasungsaufbau nach 1978 unwahrscheinlich."
@@ -1430,9 +1430,9 @@ Module Modul_Calc
                         ' for year codes other than 2 to 5 combined with a spacing code other than
                         ' 1.
                         Select Case intJahr
-                            Case 5
+                            Case nach2005
                                 Return 0.75
-                            Case 2, 3, 4
+                            Case j1978bis1989, j1989bis1998, j1998bis2005
                                 Return 0.75
                             Case Else
 
@@ -1449,7 +1449,7 @@ Module Modul_Calc
 
                     Else
                         ' Zwei-Scheiben WD-Glas
-                        If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 1 Or Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 2 Then
+                        If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = vor1978 Or Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = j1978bis1989 Then
                             txtFehler &= vbNewLine & "Zwei-Scheiben WD-Glas vor 1989 unwahrscheinlich."
                             Return 0.5
                         Else
@@ -1460,7 +1460,7 @@ Module Modul_Calc
                 Case dreifach
                     ' Dreifachverglasung
                     If Projekt.Fassade(iFassade).Fenster(iFenster).Verglasungsinfo1.Beschichtung = ohne Then
-                        If intJahr = 2 Then
+                        If intJahr = j1978bis1989 Then
                             Return 0.65
                         Else
                             txtFehler &= vbNewLine & "Dreifacher Verglasungsaufbau außerhalb von 1978 bis 1989 unwahrscheinlich."
@@ -1470,7 +1470,7 @@ Module Modul_Calc
 
                     Else
                         'Drei-Scheiben WD-Glas
-                        If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 4 Or Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 5 Then
+                        If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = j1998bis2005 Or Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = nach2005 Then
                             Return 0.4
                         Else
                             txtFehler &= vbNewLine & "Drei-Scheiben WD-Glas vor 1998 unwahrscheinlich."
@@ -1483,7 +1483,7 @@ Module Modul_Calc
                     Return 0.75
                 Case V2plus1
                     ' 2 + 1  Scheiben 
-                    If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 4 Or Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = 5 Then
+                    If Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = j1998bis2005 Or Projekt.Fassade(iFassade).Fenster(iFenster).Fensterinfo.Baujahr = nach2005 Then
                         txtFehler &= vbNewLine & "2 + 1 Verglasungsaufbau nach 1998 unwahrscheinlich."
                         Return 0.65
                     Else

@@ -51,7 +51,7 @@ Module Modul_DEFAULT
 
         DEFAULT_Projekt.Fenster.Fensterinfo.Anzahl = 1
         DEFAULT_Projekt.Fenster.Fensterinfo.lfdNr = "X. Bestandsfenster"
-        DEFAULT_Projekt.Fenster.Fensterinfo.Baujahr = 2
+        DEFAULT_Projekt.Fenster.Fensterinfo.Baujahr = j1978bis1989
         DEFAULT_Projekt.Fenster.Fensterinfo.BaujahrAbweichend = False
         DEFAULT_Projekt.Fenster.Fensterinfo.Himmelsrichtung = Get_HimmelsrichtungsWinkel("West")
         DEFAULT_Projekt.Fenster.Fensterinfo.Neigung = G90senkrecht
@@ -90,9 +90,9 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Rahmenanteil.RV_unten = 0
         DEFAULT_Projekt.Fenster.Rahmenanteil.RV_unter_h2 = 0
 
-        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Baujahr = 2
+        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Baujahr = j1978bis1989
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.gleichFenster = True
-        DEFAULT_Projekt.Fenster.Verglasungsinfo1.RandverbundAbstand = 1
+        DEFAULT_Projekt.Fenster.Verglasungsinfo1.RandverbundAbstand = RV_Abstand_AluStahl
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.RandverbundThermisch = 0
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Scheibenzwischenraeume = 4
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Sprossen.SprossenArt = 0

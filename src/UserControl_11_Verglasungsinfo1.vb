@@ -120,8 +120,8 @@ Public Class UserControl_11_Verglasungsinfo1
         End Select
 
         Select Case Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.RandverbundAbstand
-            Case 1 : RB_RV_Abstand_AluStahl.Checked = True          'altmodisch
-            Case 2 : RB_RV_Abstand_KunstEdel.Checked = True         'modern
+            Case RV_Abstand_AluStahl : RB_RV_Abstand_AluStahl.Checked = True          'altmodisch
+            Case RV_Abstand_KunstEdel : RB_RV_Abstand_KunstEdel.Checked = True         'modern
         End Select
         CB_Verglasung_Scheibenzwischenraeume.Text = Get_Str_Scheibenzwischenraeume(Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Scheibenzwischenraeume)
 
@@ -297,9 +297,9 @@ Public Class UserControl_11_Verglasungsinfo1
         End If
 
         If (RB_RV_Abstand_AluStahl.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.RandverbundAbstand = 1
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.RandverbundAbstand = RV_Abstand_AluStahl
         ElseIf (RB_RV_Abstand_KunstEdel.Checked = True) Then
-            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.RandverbundAbstand = 2
+            Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.RandverbundAbstand = RV_Abstand_KunstEdel
         End If
 
         Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.Scheibenzwischenraeume = Get_Const_Scheibenzwischenraeume(CB_Verglasung_Scheibenzwischenraeume.Text)
