@@ -23,14 +23,14 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Standort.Windzone = "2"
 
         DEFAULT_Projekt.GebaeudeInfo.Baujahr = 1979
-        DEFAULT_Projekt.GebaeudeInfo.Gebaeudehoehe = 1
-        DEFAULT_Projekt.GebaeudeInfo.GebNutzung = 1
-        DEFAULT_Projekt.GebaeudeInfo.Heizsystem = 3
-        DEFAULT_Projekt.GebaeudeInfo.Geschosszahl = 1
-        DEFAULT_Projekt.GebaeudeInfo.Gebaeudetyp = 1
+        DEFAULT_Projekt.GebaeudeInfo.Gebaeudehoehe = unter8m
+        DEFAULT_Projekt.GebaeudeInfo.GebNutzung = Wohngebaeude
+        DEFAULT_Projekt.GebaeudeInfo.Heizsystem = Heizoel
+        DEFAULT_Projekt.GebaeudeInfo.Geschosszahl = bis2
+        DEFAULT_Projekt.GebaeudeInfo.Gebaeudetyp = Einfamilienhaus
         DEFAULT_Projekt.GebaeudeInfo.istSaniert = False
         DEFAULT_Projekt.GebaeudeInfo.JahrSaniert = 1975
-        DEFAULT_Projekt.GebaeudeInfo.Lueftung = 2
+        DEFAULT_Projekt.GebaeudeInfo.Lueftung = freieLueftung
         DEFAULT_Projekt.GebaeudeInfo.Restnutzung = 30
         DEFAULT_Projekt.GebaeudeInfo.SollTemperaturen = 20
 
@@ -38,16 +38,16 @@ Module Modul_DEFAULT
         ' matches OrientierungAbweichend = False below.
         DEFAULT_Projekt.Fassade.Himmelsrichtung = Get_HimmelsrichtungsWinkel("West")
         DEFAULT_Projekt.Fassade.Bezeichnung = "West Fassade"
-        DEFAULT_Projekt.Fassade.Windexposition = 2
-        DEFAULT_Projekt.Fassade.Strahlungsaustausch = 2
+        DEFAULT_Projekt.Fassade.Windexposition = durchschnittlicheAbschirmung
+        DEFAULT_Projekt.Fassade.Strahlungsaustausch = durchschnittlicheLage
         DEFAULT_Projekt.Fassade.Aussenlaermsituation = enuAussenlaermsituation.kein
         DEFAULT_Projekt.Fassade.Beurteilungspegel = 45
         DEFAULT_Projekt.Fassade.Schalldaemmung = 20
         DEFAULT_Projekt.Fassade.Schienenverkehr = False
         DEFAULT_Projekt.Fassade.Schienenverkehrssituation = 0
         DEFAULT_Projekt.Fassade.Strassenverkehr = True
-        DEFAULT_Projekt.Fassade.Strassenverkehrssituation = 1
-        DEFAULT_Projekt.Fassade.StrassenVerkehrtsaufkommen = 2
+        DEFAULT_Projekt.Fassade.Strassenverkehrssituation = Wohnstrasse
+        DEFAULT_Projekt.Fassade.StrassenVerkehrtsaufkommen = mittel
 
         DEFAULT_Projekt.Fenster.Fensterinfo.Anzahl = 1
         DEFAULT_Projekt.Fenster.Fensterinfo.lfdNr = "X. Bestandsfenster"
@@ -55,8 +55,8 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Fensterinfo.BaujahrAbweichend = False
         DEFAULT_Projekt.Fenster.Fensterinfo.Himmelsrichtung = Get_HimmelsrichtungsWinkel("West")
         DEFAULT_Projekt.Fenster.Fensterinfo.Neigung = G90senkrecht
-        DEFAULT_Projekt.Fenster.Fensterinfo.Brandschutz = 1
-        DEFAULT_Projekt.Fenster.Fensterinfo.Sicherheit = 1
+        DEFAULT_Projekt.Fenster.Fensterinfo.Brandschutz = keineAnforderungen
+        DEFAULT_Projekt.Fenster.Fensterinfo.Sicherheit = ohneSchutzfunktion
         DEFAULT_Projekt.Fenster.Fensterinfo.Schallschutzfenster = False
         DEFAULT_Projekt.Fenster.Fensterinfo.OrientierungAbweichend = False
         DEFAULT_Projekt.Fenster.Fensterinfo.Verschattung_Links = False
@@ -65,13 +65,13 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Fensterinfo.Verschattung_Vorne = False
 
         DEFAULT_Projekt.Fenster.Rahmeninfo.Blendrahmen = 68
-        DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenluefter = 1
+        DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenluefter = Rahmenluefter_ohne
         DEFAULT_Projekt.Fenster.Rahmeninfo.Funktionsfugen = Falzdichtungen_mehrAls1
         DEFAULT_Projekt.Fenster.Rahmeninfo.Fluegelrahmen = 68
         DEFAULT_Projekt.Fenster.Rahmeninfo.Funktionsfugen = Falzdichtung_ohneOderBeschaedigt
-        DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenart = 1
+        DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenart = Einfachfenster
         DEFAULT_Projekt.Fenster.Rahmeninfo.Rahmenmaterial = Holz
-        DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt = 2
+        DEFAULT_Projekt.Fenster.Rahmeninfo.RahmenmaterialArt = Weichholz
 
         DEFAULT_Projekt.Fenster.Rahmenanteil.Fenstertyp = 1
         DEFAULT_Projekt.Fenster.Rahmenanteil.b1 = 1230
@@ -94,9 +94,9 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.gleichFenster = True
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.RandverbundAbstand = RV_Abstand_AluStahl
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.RandverbundThermisch = 0
-        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Scheibenzwischenraeume = 4
+        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Scheibenzwischenraeume = mm12
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Sprossen.SprossenArt = 0
-        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Sprossen.SprossenKreuz = 1
+        DEFAULT_Projekt.Fenster.Verglasungsinfo1.Sprossen.SprossenKreuz = KreuzEinfach
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Verglasungsaufbau = zweifach
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Beschichtung = ohne
         DEFAULT_Projekt.Fenster.Verglasungsinfo1.Messwert = False
@@ -111,7 +111,7 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Einbauinfo.FugeAussen = True
         DEFAULT_Projekt.Fenster.Einbauinfo.FugeInnen = True
 
-        DEFAULT_Projekt.Fenster.Rollladen.UWert_AufsatzRK = 2
+        DEFAULT_Projekt.Fenster.Rollladen.UWert_AufsatzRK = nachtraeglichGedaemmt
         DEFAULT_Projekt.Fenster.Rollladen.Hohe_AufsatzRK = 200
         DEFAULT_Projekt.Fenster.Rollladen.Rollladenkasten = RLKEinbau
         DEFAULT_Projekt.Fenster.Rollladen.Vorbau_Behang = Vorbau_Behanginnen
@@ -135,7 +135,7 @@ Module Modul_DEFAULT
         DEFAULT_Projekt.Fenster.Austauschfenster.F_Rahmenanteil.RV_unten = 0
         DEFAULT_Projekt.Fenster.Austauschfenster.F_Rahmenanteil.RV_unter_h2 = 0
         DEFAULT_Projekt.Fenster.Austauschfenster.R_Sprossen.SprossenArt = 0
-        DEFAULT_Projekt.Fenster.Austauschfenster.R_Sprossen.SprossenKreuz = 1
+        DEFAULT_Projekt.Fenster.Austauschfenster.R_Sprossen.SprossenKreuz = KreuzEinfach
         DEFAULT_Projekt.Fenster.Austauschfenster.R_Sprossen_VonBestand = True
         DEFAULT_Projekt.Fenster.Austauschfenster.RL_Durchgangskoeff = 0.85
         DEFAULT_Projekt.Fenster.Austauschfenster.RL_Hoehe = 200
