@@ -96,7 +96,7 @@ Module Modul_DataIO
         REFERENZ_Fenster(fd).Bezeichnung = "Grundeinstellung"
         REFERENZ_Fenster(fd).P_Durchlasswiderstand = 1.67
         REFERENZ_Fenster(fd).R_Uf = 1.2
-        REFERENZ_Fenster(fd).R_Werkstoff = 3
+        REFERENZ_Fenster(fd).R_Werkstoff = R_Kunststoff
         REFERENZ_Fenster(fd).V_g = 0.62
         REFERENZ_Fenster(fd).V_Psi = 0.055
         REFERENZ_Fenster(fd).V_Ug = 1.1

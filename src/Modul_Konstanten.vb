@@ -1323,7 +1323,7 @@ Module Modul_Konstanten
                 ' An unmatched text here gives the literal 4, the code of TRY_4_Potsdam, instead
                 ' of 0. The literal does not follow the constant if TRY_4_Potsdam is ever
                 ' renumbered. Get_Str_Testreferenzjahr has no such default and returns "" for 0.
-                Return 4 ' Standard --> Potsdam 4
+                Return TRY_4_Potsdam ' Standard
         End Select
     End Function
 
