@@ -343,7 +343,8 @@ Module Modul_DEFAULT
 
     Sub Set_DEFAULT_Rollladenkasten(ByVal iFassade As Integer, ByVal iFenster As Integer)
 
-        ' Copies the shutter-box type, the top-box U-value and height, the front-mounted curtain and the operation mode.
+        ' Copies the shutter-box type, the top-box U-value and height, the front-mounted curtain
+        ' and the operation mode.
         With Projekt.Fassade(iFassade).Fenster(iFenster).Rollladen
             .UWert_AufsatzRK = DEFAULT_Projekt.Fenster.Rollladen.UWert_AufsatzRK
             .Vorbau_Behang = DEFAULT_Projekt.Fenster.Rollladen.Vorbau_Behang
