@@ -272,10 +272,12 @@ Public Class UserControl_15_Austauschfenster
         If ChB_Typ.Checked Then
             Panel_Referenzfenster.Enabled = False
             CB_ReferenzTyp.Enabled = True
-            If CB_ReferenzTyp.Items.Count > 0 Then CB_ReferenzTyp.SelectedValue = "Werkseinstellung"
-            ' Setting the text selects the first catalogue entry, which copies its values through
-            ' SelectedIndexChanged.
-            If CB_ReferenzTyp.Items.Count > 0 Then CB_ReferenzTyp.Text = REFERENZ_Fenster(0).Bezeichnung
+            If CB_ReferenzTyp.Items.Count > 0 Then
+                CB_ReferenzTyp.SelectedValue = "Werkseinstellung"
+                ' Setting the text selects the first catalogue entry, which copies its values
+                ' through SelectedIndexChanged.
+                CB_ReferenzTyp.Text = REFERENZ_Fenster(0).Bezeichnung
+            End If
         Else
             Panel_Referenzfenster.Enabled = True
             CB_ReferenzTyp.Enabled = False
