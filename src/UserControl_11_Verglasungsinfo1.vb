@@ -337,8 +337,8 @@ Public Class UserControl_11_Verglasungsinfo1
         End If
 
         Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.UgWert_Berechnet = CSng(TB_UgWert_Berechnet.Text)
-        ' CSng raises an exception if either box holds empty or non-numeric text.
-        Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.UgWert_Messwert = CSng(TB_UgWert_Messwert.Text)
+        ' A measured-value box left empty or holding no number keeps the stored value.
+        If IsNumeric(TB_UgWert_Messwert.Text) Then Projekt.Fassade(iFa).Fenster(iFe).Verglasungsinfo1.UgWert_Messwert = CSng(TB_UgWert_Messwert.Text)
 
         ' Runs last, so the main form recalculates from the values just stored.
         Form_Haupt.Update_Calc()

@@ -42,6 +42,17 @@ Public Class FensterSchirmeTests
     End Sub
 
     <Fact>
+    Public Sub Verglasung_speichert_auch_bei_leerem_Messwert()
+        Dim F As Form_Haupt = Demo()
+        Dim UC As UserControl_11_Verglasungsinfo1 = Zeige(F.TreeView_Navi.Nodes(0).Nodes(3).Nodes(2).Nodes(3))
+        UC.ChB_Messwert_Ug.Checked = True
+        UC.TB_UgWert_Messwert.Text = ""
+        UC.RB_LowE.Checked = True
+        Assert.Equal(LowE, Projekt.Fassade(0).Fenster(0).Verglasungsinfo1.Beschichtung)
+        Assert.True(Projekt.Fassade(0).Fenster(0).Verglasungsinfo1.Messwert)
+    End Sub
+
+    <Fact>
     Public Sub Ungedaemmter_Aufsatzkasten_hebt_qe()
         Demo()
         Projekt.Fassade(0).Fenster(0).Rollladen.Rollladenkasten = 4
