@@ -11,8 +11,8 @@ Module Modul_DataIO
 
     ''' <summary>
     ''' Writes the reference-window catalogue REFERENZ_Fenster to Ref.DEF beside the executable, one
-    ''' Referenzfenster element per array slot in array order. Any exception is caught and dropped,
-    ''' so the caller gets no sign of a failed save.
+    ''' Referenzfenster element per array slot in array order. Any exception is caught and reported
+    ''' in a message box, so a failed save is not taken for a saved catalogue.
     ''' </summary>
     Public Sub Referenz_speichern()
         Try
@@ -74,7 +74,7 @@ Module Modul_DataIO
             End If
 
         Catch ex As Exception
-
+            MsgBox("Die Referenzfenster konnten nicht gespeichert werden." & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Referenzfenster")
         End Try
 
     End Sub
@@ -171,7 +171,7 @@ Module Modul_DataIO
     ''' <summary>
     ''' Writes the project folder and DEFAULT_Projekt to UWin.DEF beside the executable. This file
     ''' holds one facade and one window template under the Projekt root and uses the same element
-    ''' names as project files. Exceptions are caught and dropped.
+    ''' names as project files. Exceptions are caught and reported in a message box.
     ''' </summary>
     Public Sub Standard_speichern()
         Try
@@ -412,7 +412,7 @@ Module Modul_DataIO
             xmlWriter.Close()
 
         Catch ex As Exception
-
+            MsgBox("Die Standardeinstellungen konnten nicht gespeichert werden." & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Standardeinstellungen")
         End Try
     End Sub
 
@@ -701,8 +701,8 @@ Module Modul_DataIO
     ''' <summary>
     ''' Writes Projekt to a .UWin file. The layout is a Projekt root with the header sections, then
     ''' one Fassade per facade, each holding one Fenster per window with seven section elements.
-    ''' Every exception is caught and dropped, so the caller cannot tell whether the file was
-    ''' written.
+    ''' Every exception is caught and reported in a message box, so a failed save is not taken for a
+    ''' written file.
     ''' </summary>
     Public Sub Projekt_speichern(ByVal bXML As Boolean, Optional ByVal Pfad As String = "")
         Try
@@ -711,8 +711,8 @@ Module Modul_DataIO
             ' C:\Projekte and stProjekt_Name Haus give C:\Projekte\Haus.UWin.
             Dim strPfadUndName As String = stProjekt_Pfad & "\" & stProjekt_Name & ".UWin"
             ' With bXML True, Pfad is used as the complete file path, extension included. If Pfad
-            ' stays at its empty default, the writer constructor below throws, the exception is
-            ' swallowed and nothing is saved.
+            ' stays at its empty default, the writer constructor below throws, nothing is saved and
+            ' the message at the end says so.
             If bXML = True Then strPfadUndName = Pfad
 
             ' Skipped when the panel is empty. Only its first control is hidden and shown again.
@@ -1023,8 +1023,7 @@ Module Modul_DataIO
             xmlWriter.Close()
 
         Catch ex As Exception
-
-
+            MsgBox("Das Projekt konnte nicht gespeichert werden." & vbCrLf & ex.Message, MsgBoxStyle.OkOnly, "Projekt")
         End Try
     End Sub
 
