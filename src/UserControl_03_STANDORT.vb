@@ -361,6 +361,8 @@ Public Class UserControl_03_Standort
             bLoad = False
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
+            bLoad = False
         End Try
 
     End Sub

@@ -10,6 +10,15 @@ Public Class StandortTests
     Public Sub Klick_in_die_Karte_fuellt_den_Standort_und_die_Ergebnisse_folgen()
         Dim F As Form_Haupt = Demo()
         Dim UC As UserControl_03_Standort = Zeige(F.TreeView_Navi.Nodes(0).Nodes(1))
+        ' A site south of the map finds no region; the screen still saves and the cursor is back.
+        UC.TB_Breitengrad.Text = "-10"
+        BeiDialog(Of Form)(Sub(M) M.Close(), "Verbindung")
+        Rufe(UC, "Button_GK_Click", UC.Button_GK, EventArgs.Empty)
+        Assert.Equal(Cursors.Default, UC.Cursor)
+        UC.ChB_Fluglaerm.Checked = True
+        Zeige(F.TreeView_Navi.Nodes(0).Nodes(0))
+        Assert.True(Projekt.Standort.Fluglaerm)
+        UC = Zeige(F.TreeView_Navi.Nodes(0).Nodes(1))
         Klick(UC, 190, 250, False)
         Assert.True(UC.Button_Uebersicht.Visible)
         Klick(UC, 100, 250, True)
