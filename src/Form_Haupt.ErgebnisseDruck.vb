@@ -53,7 +53,7 @@ Partial Public Class Form_Haupt
             'CO2
             CO2 = CInt(Get_CO2(False) * 10) / 10
             ' -1 marks a CO2 value that could not be computed. It survives the rounding (-1 * 10 =
-            ' -10, back to -1) and is shown as a dash.
+            ' -10, back to -1) and is shown as a dash, and so is the difference.
             CO2_Aus = CInt(Get_CO2(True) * 10) / 10
             If CO2 = -1 Or CO2_Aus = -1 Then
                 If CO2 = -1 Then
@@ -66,6 +66,7 @@ Partial Public Class Form_Haupt
                 Else
                     Label_Erg_CO2_Aus.Text = CO2_Aus
                 End If
+                Label_Erg_CO2_Dif.Text = "-"
             Else
                 Label_Erg_CO2.Text = CO2
                 Label_Erg_CO2_Aus.Text = CO2_Aus
@@ -302,8 +303,8 @@ Partial Public Class Form_Haupt
         Dim i As Integer
         Dim j As Integer
 
-        If Math.IEEERemainder(Projekt.Fassade.Length, 6) > 0 Then 'Anzahl der Fassadendaten
-            AnzFasPage = AnzFasPage + (Projekt.Fassade.Length - Math.IEEERemainder(Projekt.Fassade.Length, 6)) / 6 + 1
+        If (Projekt.Fassade.Length Mod 6) > 0 Then 'Anzahl der Fassadendaten
+            AnzFasPage = AnzFasPage + (Projekt.Fassade.Length - (Projekt.Fassade.Length Mod 6)) / 6 + 1
         Else
             AnzFasPage = AnzFasPage + Projekt.Fassade.Length / 6
         End If
@@ -314,10 +315,10 @@ Partial Public Class Form_Haupt
                 AnzFen = AnzFen + 1
             Next j
         Next i
-        If Math.IEEERemainder(AnzFen, 46) = 0 Then  'Anzahl seiten für Fenster1+Fenster2
+        If (AnzFen Mod 46) = 0 Then  'Anzahl seiten für Fenster1+Fenster2
             AnzFasPage = AnzFasPage + AnzFen / 46
         Else
-            AnzFasPage = AnzFasPage + (AnzFen - Math.IEEERemainder(AnzFen, 46)) / 46 + 1
+            AnzFasPage = AnzFasPage + (AnzFen - (AnzFen Mod 46)) / 46 + 1
         End If
         Max_Page = AnzFasPage
     End Function
@@ -338,10 +339,10 @@ Partial Public Class Form_Haupt
                 AnzFenster = AnzFenster + 1
             Next k
         Next i
-        If Math.IEEERemainder(AnzFenster, 46) = 0 Then  'Anzahl seiten für Fenster1+Fenster2
+        If (AnzFenster Mod 46) = 0 Then  'Anzahl seiten für Fenster1+Fenster2
             AnzSeiten = AnzSeiten + AnzFenster / 46
         Else
-            AnzSeiten = AnzSeiten + (AnzFenster - Math.IEEERemainder(AnzFenster, 46)) / 46 + 1
+            AnzSeiten = AnzSeiten + (AnzFenster - (AnzFenster Mod 46)) / 46 + 1
         End If
         Max_Page_2 = AnzSeiten
     End Function
@@ -528,8 +529,8 @@ Partial Public Class Form_Haupt
     End Sub
 
     ''' <summary>
-    ''' Short summary: page 1 is the title and every further page is a summary page. Page 2 resets
-    ''' the cursor to the first window.
+    ''' Short summary: page 1 is the title and every further page is a summary page. The first
+    ''' summary page printed sets the cursor to its first window, 46 windows per page from page 2.
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         Dim g As Graphics = e.Graphics 'Set Graphics to work with
@@ -545,9 +546,14 @@ Partial Public Class Form_Haupt
                 Print_Seite1(g, 2)
             End If
         ElseIf iPage >= 2 Then
-            If iPage = 2 Then
+            If Print_Fassade = -1 Then
                 Print_Fassade = 0
-                Print_Fenster = 0
+                Print_Fenster = (iPage - 2) * 46
+                iSeiteAbschluss = iPage - 2
+                Do While Print_Fassade < Projekt.Fassade.Length - 1 AndAlso Print_Fenster >= Projekt.Fassade(Print_Fassade).Fenster.Length
+                    Print_Fenster -= Projekt.Fassade(Print_Fassade).Fenster.Length
+                    Print_Fassade += 1
+                Loop
             End If
             If PrintDocument2.PrinterSettings.ToPage >= iPage Then
                 Print_Abschluss_Seite(g, True)

@@ -478,8 +478,8 @@ Module Modul_Print
     Private Function Get_Seitenzahl_Fenster() As Integer
         'Abschlussseiten der Fassade
         Dim i As Integer
-        ' Start value 2 + Length \ 6, so 2 for up to five facades.
-        Get_Seitenzahl_Fenster = 2 + Math.DivRem(Projekt.Fassade.Length, 6, i)
+        ' Start value 2 + (Length - 1) \ 6, so 2 for up to six facades, which fit on one page.
+        Get_Seitenzahl_Fenster = 2 + Math.DivRem(Projekt.Fassade.Length - 1, 6, i)
 
         'Fenstereinträge davor
         For iFas As Integer = 0 To Form_Haupt.Print_Fassade - 1
@@ -1444,7 +1444,7 @@ Module Modul_Print
             Next
 
             'Letzte Seiten abzüglich aktueller Seite
-            Get_Seitenzahl_Abschlussseiten = Get_Seitenzahl_Abschlussseiten + 2 + Math.DivRem(Projekt.Fassade.Length, 6, Nothing)
+            Get_Seitenzahl_Abschlussseiten = Get_Seitenzahl_Abschlussseiten + 2 + Math.DivRem(Projekt.Fassade.Length - 1, 6, Nothing)
             ' The +1 turns the count of earlier pages into this page's number; iSeiteAbschluss
             ' adds the overview pages already printed.
             Get_Seitenzahl_Abschlussseiten = Get_Seitenzahl_Abschlussseiten + 1 + iSeiteAbschluss

@@ -35,6 +35,12 @@ Public Class ProjektSchirmeTests
         Assert.NotEqual(qe, F.Label_Erg_Qe.Text)
         Assert.Equal(CByte(j1989bis1998), Projekt.Fassade(0).Fenster(0).Fensterinfo.Baujahr)
         Assert.Equal(vor1978, Projekt.Fassade(0).Fenster(1).Fensterinfo.Baujahr)
+        ' Single stoves give no CO2 value, so there is no difference either.
+        UC = Zeige(F.TreeView_Navi.Nodes(0).Nodes(2))
+        UC.CB_Heizsystem.Text = Get_Str_Heizsystem(Einzelfeuerstaetten)
+        Zeige(F.TreeView_Navi.Nodes(0).Nodes(0))
+        Assert.Equal("-", F.Label_Erg_CO2.Text)
+        Assert.Equal("-", F.Label_Erg_CO2_Dif.Text)
     End Sub
 
 End Class
